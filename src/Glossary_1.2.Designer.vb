@@ -1,0 +1,52 @@
+Partial Class Glossary_1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents lblBinomial As System.Windows.Forms.Label
+    Friend WithEvents lblInflectionPoint As System.Windows.Forms.Label
+    Friend WithEvents lblLocalMinimum As System.Windows.Forms.Label
+    Friend WithEvents lblLocalMaximum As System.Windows.Forms.Label
+    Friend WithEvents lblGrowth As System.Windows.Forms.Label
+    Friend WithEvents lblDecay As System.Windows.Forms.Label
+    Friend WithEvents lblFutureValue As System.Windows.Forms.Label
+    Friend WithEvents lblFocalAxis As System.Windows.Forms.Label
+    Friend WithEvents lblCompressionStretch As System.Windows.Forms.Label
+    Friend WithEvents lblLinearCombination As System.Windows.Forms.Label
+    Friend WithEvents lblLinearlyIndependent As System.Windows.Forms.Label
+    Friend WithEvents lblDegreePolynomial As System.Windows.Forms.Label
+    Friend WithEvents lblEvenFunction As System.Windows.Forms.Label
+    Friend WithEvents lblDomain As System.Windows.Forms.Label
+    Friend WithEvents lblGeneralFormCubic As System.Windows.Forms.Label
+    Friend WithEvents lblContinuous As System.Windows.Forms.Label
+    Friend WithEvents lblDiscontinuity As System.Windows.Forms.Label
+    Friend WithEvents lblCurve As System.Windows.Forms.Label
+    Friend WithEvents lblIndependentVariable As System.Windows.Forms.Label
+    Friend WithEvents lblDependentVariable As System.Windows.Forms.Label
+    Friend WithEvents lblCommonLog As System.Windows.Forms.Label
+    Friend WithEvents lblFibonacci As System.Windows.Forms.Label
+    Friend WithEvents lblAlgorithm As System.Windows.Forms.Label
+    Friend WithEvents lblLatinHypercube As System.Windows.Forms.Label
+    Friend WithEvents lblCoefficient As System.Windows.Forms.Label
+    Friend WithEvents lblFactorial As System.Windows.Forms.Label
+    Friend WithEvents lblArithmeticMean As System.Windows.Forms.Label
+    Friend WithEvents lblGeometricMean As System.Windows.Forms.Label
+    Friend WithEvents lblHarmonicMean As System.Windows.Forms.Label
+    Friend WithEvents lblEquidistant As System.Windows.Forms.Label
+    Friend WithEvents lblDirectrix As System.Windows.Forms.Label
+    Friend WithEvents lblEuclideanSpace As System.Windows.Forms.Label
+    Friend WithEvents lblFunction As System.Windows.Forms.Label
+    Friend WithEvents lblArithmetricSequence As System.Windows.Forms.Label
+    Friend WithEvents lblGeometricSequence As System.Windows.Forms.Label
+    Friend WithEvents lblHarmonicSequence As System.Windows.Forms.Label
+    Friend WithEvents lblExperimentalProbability As System.Windows.Forms.Label
+    Friend WithEvents lblGCF As System.Windows.Forms.Label
+    Friend WithEvents lblLCM As System.Windows.Forms.Label
+    Friend WithEvents lblInterest As System.Windows.Forms.Label
+    Friend WithEvents lblElimination As System.Windows.Forms.Label
+    Friend WithEvents lblGeneralConic As System.Windows.Forms.Label
+    Friend WithEvents lblConicSection As System.Windows.Forms.Label
+    Friend WithEvents lblHyperbola As System.Windows.Forms.Label
+    Friend WithEvents lblCircle As System.Windows.Forms.Label
+    Friend WithEvents lblEllipse As System.Windows.Forms.Label
+End Class

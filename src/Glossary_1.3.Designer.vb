@@ -1,0 +1,50 @@
+Partial Class Glossary_1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblLimaconOfPascal As System.Windows.Forms.Label
+    Friend WithEvents lblHypocycloid As System.Windows.Forms.Label
+    Friend WithEvents lblEpicycloid As System.Windows.Forms.Label
+    Friend WithEvents lblCatenary As System.Windows.Forms.Label
+    Friend WithEvents lblFoliumOfDescartes As System.Windows.Forms.Label
+    Friend WithEvents lblCissoidOfDiocles As System.Windows.Forms.Label
+    Friend WithEvents lblCycloid As System.Windows.Forms.Label
+    Friend WithEvents lblLogarithmicSpiral As System.Windows.Forms.Label
+    Friend WithEvents lblInverse As System.Windows.Forms.Label
+    Friend WithEvents lblDeltoid As System.Windows.Forms.Label
+    Friend WithEvents lblAstroid As System.Windows.Forms.Label
+    Friend WithEvents lblLognormalDistribution As System.Windows.Forms.Label
+    Friend WithEvents lblAsymptote As System.Windows.Forms.Label
+    Friend WithEvents lblCurvature As System.Windows.Forms.Label
+    Friend WithEvents lblInterestRate As System.Windows.Forms.Label
+    Friend WithEvents lblExtraneousRoots As System.Windows.Forms.Label
+    Friend WithEvents lblAbscissa As System.Windows.Forms.Label
+    Friend WithEvents lblCompletingTheSquare As System.Windows.Forms.Label
+    Friend WithEvents lblComplexFraction As System.Windows.Forms.Label
+    Friend WithEvents lblImproperFraction As System.Windows.Forms.Label
+    Friend WithEvents lblAddend As System.Windows.Forms.Label
+    Friend WithEvents lblFraction As System.Windows.Forms.Label
+    Friend WithEvents lblDecimal As System.Windows.Forms.Label
+    Friend WithEvents lblFactoring As System.Windows.Forms.Label
+    Friend WithEvents lblIndependentEquations As System.Windows.Forms.Label
+    Friend WithEvents lblDependentEquations As System.Windows.Forms.Label
+    Friend WithEvents lblDenominator As System.Windows.Forms.Label
+    Friend WithEvents lblDistanceFormula As System.Windows.Forms.Label
+    Friend WithEvents lblInverseVariation As System.Windows.Forms.Label
+    Friend WithEvents lblDirectVariation As System.Windows.Forms.Label
+    Friend WithEvents lblExpression As System.Windows.Forms.Label
+    Friend WithEvents lblDifference As System.Windows.Forms.Label
+    Friend WithEvents lblDividend As System.Windows.Forms.Label
+    Friend WithEvents lblExtrema As System.Windows.Forms.Label
+    Friend WithEvents lblLowestTerms As System.Windows.Forms.Label
+    Friend WithEvents lblInconsistentEquations As System.Windows.Forms.Label
+    Friend WithEvents lblInterceptGraph As System.Windows.Forms.Label
+    Friend WithEvents lblLowestCommonDenominator As System.Windows.Forms.Label
+    Friend WithEvents lblGreatestCommonDivisor As System.Windows.Forms.Label
+    Friend WithEvents lblLikeTerms As System.Windows.Forms.Label
+    Friend WithEvents lblConsistentEquations As System.Windows.Forms.Label
+    Friend WithEvents lblAssociativeProperty As System.Windows.Forms.Label
+    Friend WithEvents lblDistributiveProperty As System.Windows.Forms.Label
+    Friend WithEvents lblInverseProperty As System.Windows.Forms.Label
+    Friend WithEvents lblCommutativeProperty As System.Windows.Forms.Label
+    Friend WithEvents lblIdentityProperty As System.Windows.Forms.Label
+End Class
