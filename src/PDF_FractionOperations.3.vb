@@ -16,13 +16,13 @@ Partial Public Class PDF_FractionOperations
         readValues()
         If iError > 0 Then Exit Sub
 
-        PDF_BasicModule.FractionPiecesLimit(a, 1000000, aNum, aDenom)
+        zF.FractionPiecesLimit(a, 1000000, aNum, aDenom)
         ' The mixed-number steps appear only when the fraction is improper, that is, when the
         ' numerator's magnitude is at least the denominator. This assumes aDenom is positive.
         If Math.Abs(aNum) >= aDenom Then
             pnlMixed.Show()
             grpA.Show()
-            PDF_BasicModule.WriteFraction(a, outString1, outString2)
+            zF.WriteFraction(a, outString1, outString2)
             txtAstart.Text = outString2
             txtAtop1.Text = CStr(aNum \ aDenom * aDenom)
             txtAbottom1.Text = CStr(aDenom)
@@ -35,11 +35,11 @@ Partial Public Class PDF_FractionOperations
         ' "b" follows the same mixed-number path as "a" and uses the same outString variables.
         ' Those are overwritten here, so their values for "a" are no longer available after this
         ' point.
-        PDF_BasicModule.FractionPiecesLimit(b, 1000000, bNum, bDenom)
+        zF.FractionPiecesLimit(b, 1000000, bNum, bDenom)
         If Math.Abs(bNum) >= bDenom Then
             pnlMixed.Show()
             grpB.Show()
-            PDF_BasicModule.WriteFraction(b, outString1, outString2)
+            zF.WriteFraction(b, outString1, outString2)
             txtBstart.Text = outString2
             txtBtop1.Text = CStr(bNum \ bDenom * bDenom)
             txtBbottom1.Text = CStr(bDenom)
@@ -63,7 +63,7 @@ Partial Public Class PDF_FractionOperations
             txtAddBottom5.Text = RF(bDenom, 0)
             cArray(1) = aDenom
             cArray(2) = bDenom
-            PDF_BasicModule.LCM(cArray, lcmValue)
+            zF.LCM(cArray, lcmValue)
             ' The multiplier is shown as k/k, which is 1 in the form needed to reach the common
             ' denominator. For 3/4 + 5/6, lcmValue = 12, so it is 3/3 here and 2/2 for b, giving
             ' 9/12 + 10/12 = 19/12.
@@ -86,7 +86,7 @@ Partial Public Class PDF_FractionOperations
             txtAddBottom9.Text = RF(cDenom, 0)
             cArray(1) = cNum
             cArray(2) = cDenom
-            PDF_BasicModule.GCF(cArray, gcfValue)
+            zF.GCF(cArray, gcfValue)
             txtAddTop10.Text = RF(cNum / gcfValue, 0)
             txtAddBottom10.Text = RF(cDenom / gcfValue, 0)
             ' The whole-number parts are hidden first so a mixed result from an earlier click does
@@ -135,7 +135,7 @@ Partial Public Class PDF_FractionOperations
             txtSubBottom5.Text = RF(bDenom, 0)
             cArray(1) = aDenom
             cArray(2) = bDenom
-            PDF_BasicModule.LCM(cArray, lcmValue)
+            zF.LCM(cArray, lcmValue)
             txtSubTop3.Text = RF(lcmValue / aDenom, 0)
             txtSubBottom3.Text = RF(lcmValue / aDenom, 0)
             txtSubTop6.Text = RF(lcmValue / bDenom, 0)
@@ -151,7 +151,7 @@ Partial Public Class PDF_FractionOperations
             txtSubBottom9.Text = RF(cDenom, 0)
             cArray(1) = cNum
             cArray(2) = cDenom
-            PDF_BasicModule.GCF(cArray, gcfValue)
+            zF.GCF(cArray, gcfValue)
             txtSubTop10.Text = RF(cNum / gcfValue, 0)
             txtSubBottom10.Text = RF(cDenom / gcfValue, 0)
             lblSubEqual.Hide()
@@ -191,7 +191,7 @@ Partial Public Class PDF_FractionOperations
             txtMultBottom3.Text = RF(cDenom, 0)
             cArray(1) = cNum
             cArray(2) = cDenom
-            PDF_BasicModule.GCF(cArray, gcfValue)
+            zF.GCF(cArray, gcfValue)
             txtMultTop4.Text = RF(cNum / gcfValue, 0)
             txtMultBottom4.Text = RF(cDenom / gcfValue, 0)
             lblMultEqual.Hide()
@@ -243,7 +243,7 @@ Partial Public Class PDF_FractionOperations
             End If
             cArray(1) = cNum
             cArray(2) = cDenom
-            PDF_BasicModule.GCF(cArray, gcfValue)
+            zF.GCF(cArray, gcfValue)
             txtDivTop6.Text = RF(cNum / gcfValue, 0)
             txtDivBottom6.Text = RF(cDenom / gcfValue, 0)
             lblDivEqual.Hide()
@@ -295,7 +295,7 @@ Partial Public Class PDF_FractionOperations
         Try
             ' Any exception from Read is reported as an invalid entry. "a" is fully checked before
             ' "b" is read, and focus returns to the box that failed.
-            PDF_BasicModule.Read(a, txtA)
+            zF.Read(a, txtA)
         Catch ex As Exception
             iError = 1
             Dim outMessage As DialogResult
@@ -327,7 +327,7 @@ Partial Public Class PDF_FractionOperations
             End If
         End If
         Try
-            PDF_BasicModule.Read(b, txtB)
+            zF.Read(b, txtB)
         Catch ex As Exception
             iError = 1
             Dim outMessage As DialogResult
@@ -377,7 +377,7 @@ Partial Public Class PDF_FractionOperations
     End Sub
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
 
-        PDF_BasicModule.Print(Me)
+        zF.Print(Me)
 
     End Sub
     Private Sub btnGlossary_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGlossary.Click

@@ -1,6 +1,6 @@
 Partial Module zPrime
 
-    'The primes from 1 to 1,000,000.
+    'Every prime up to BIGGESTALLOWABLEPRIME (1,000,500): 78,537 primes, the last 1,000,457.
     Public primes() As Long
 
     Public Function IsPrime(ByVal nTest As Long)

@@ -1,0 +1,3 @@
+Public Class NT_DivisibilityHigher
+Inherits Form
+End Class

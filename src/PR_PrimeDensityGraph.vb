@@ -1,0 +1,3 @@
+Public Class PR_PrimeDensityGraph
+Inherits Form
+End Class
