@@ -111,7 +111,7 @@ Public Class NT_Divisibility
         HidePanels()
         iError = 0
 
-        ReadParameters()
+        ReadParameters(txtStartingValue)
         ' Stops before any test runs, so no result box is updated from a rejected value.
         If iError = 1 Then
             Exit Sub
@@ -513,7 +513,10 @@ Public Class NT_Divisibility
         End If
     End Sub
 
-    Private Sub ReadParameters()
+    ''' <summary>
+    ''' Shared so that NT_DivisibilityHigher reads its own box with the same checks and messages.
+    ''' </summary>
+    Friend Shared Sub ReadParameters(ByVal txtStartingValue As TextBox)
 
         Try
             ' Any text starting with "E", including the "Enter Value" placeholder, counts as
