@@ -48,6 +48,7 @@ Partial Class PR_PrimeDensityGraph
         ChartArea1.AxisX.Title = "n"
         ChartArea1.AxisY.Title = "Percent of numbers that are prime"
         ChartArea1.AxisX.LabelStyle.Interval = 2
+        ChartArea1.AxisY.LabelStyle.Format = "0.0"
         ChartArea1.Name = "ChartArea1"
         Me.densityChart.ChartAreas.Add(ChartArea1)
         Legend1.Name = "Legend1"

@@ -1,0 +1,22 @@
+Public Class PrimeDensityGraphTests
+    <Fact>
+    Public Sub ShowGraphPlotsTheTableOfTheLastGo()
+        Using density As New PR_PrimeDensity
+            density.Show()
+            density.txtK.Text = "1.08366"
+            density.btnShowResults.PerformClick()
+            Dim graph As PR_PrimeDensityGraph = density.frmPR_PrimeDensityGraph
+            graph.Show()
+            Dim columns As Double()() = {PR_PrimeDensity.Actual, PR_PrimeDensity.Gauss, PR_PrimeDensity.Legendre, PR_PrimeDensity.User}
+            For s As Integer = 0 To 3
+                Dim points = graph.densityChart.Series(s).Points
+                Assert.Equal(23, points.Count)
+                For i As Integer = 0 To 22
+                    Assert.Equal(columns(s)(i), points(i).YValues(0))
+                Next
+            Next
+            Assert.Equal(25.0, graph.densityChart.Series("Actual").Points(1).YValues(0), 6)
+            graph.Close()
+        End Using
+    End Sub
+End Class
