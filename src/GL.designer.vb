@@ -39,7 +39,7 @@ Partial Class GL
         Me.btnGo = New System.Windows.Forms.Button()
         Me.Label4 = New System.Windows.Forms.Label()
         Me.lblWhichOne = New System.Windows.Forms.Label()
-        Me.rtbResults = New System.Windows.Forms.RichTextBox()
+        Me.rtbResults = New SelectSafeRichTextBox()
         Me.btnGlossary = New System.Windows.Forms.Button()
         Me.btnCloseForm = New System.Windows.Forms.Button()
         Me.btnPrint = New System.Windows.Forms.Button()
@@ -93,7 +93,7 @@ Partial Class GL
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(374, 17)
         Me.Label6.TabIndex = 105
-        Me.Label6.Text = "Enter the numbers you wish to use, separated by commas (ex: 28. 49, 70)"
+        Me.Label6.Text = "Enter the numbers you wish to use, separated by commas (ex: 28, 49, 70)"
         Me.Label6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.Label6.UseCompatibleTextRendering = True
         '

@@ -114,8 +114,9 @@ Public Class GL
 
             ' Each column takes one unused factor of this value. Setting the used factor to 1
             ' stops a repeated prime from filling more than one column per occurrence. Columns
-            ' with no match stay 1, so 28 becomes 2 2 1 7 1.
+            ' with no match stay 1, so 28 becomes 2 2 1 7 1, and 1 (no factors) a row of 1s.
             For F = 1 To ID
+                multValues(D + 1, F) = 1
                 For E = 1 To nPrimes
                     If (sTarget(E) = multValues(0, F)) Then
                         multValues(D + 1, F) = multValues(0, F)

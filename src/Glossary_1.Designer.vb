@@ -91,7 +91,7 @@ Partial Class Glossary_1
         Me.lblDiscriminant = New System.Windows.Forms.Label()
         Me.lblCosine = New System.Windows.Forms.Label()
         Me.lblCubicFunction = New System.Windows.Forms.Label()
-        Me.rtbDefinition = New System.Windows.Forms.RichTextBox()
+        Me.rtbDefinition = New SelectSafeRichTextBox()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.btnPrint = New System.Windows.Forms.Button()
         Me.Label8 = New System.Windows.Forms.Label()

@@ -91,7 +91,7 @@ Partial Class Glossary_2
         Me.lblTrigonometry = New System.Windows.Forms.Label()
         Me.lblTheorem = New System.Windows.Forms.Label()
         Me.lblQuadraticFunction = New System.Windows.Forms.Label()
-        Me.rtbDefinition = New System.Windows.Forms.RichTextBox()
+        Me.rtbDefinition = New SelectSafeRichTextBox()
         Me.btnPrint = New System.Windows.Forms.Button()
         Me.Label8 = New System.Windows.Forms.Label()
         Me.btnCloseForm = New System.Windows.Forms.Button()

@@ -53,7 +53,7 @@ Partial Class PR_FindPrimes
         Me.btnGetPrimes = New System.Windows.Forms.Button()
         Me.Label4 = New System.Windows.Forms.Label()
         Me.primeDensityChart = New System.Windows.Forms.DataVisualization.Charting.Chart()
-        Me.rtbResults = New System.Windows.Forms.RichTextBox()
+        Me.rtbResults = New SelectSafeRichTextBox()
         Me.txtHidden = New System.Windows.Forms.TextBox()
         Me.btnGlossary = New System.Windows.Forms.Button()
         Me.btnCloseForm = New System.Windows.Forms.Button()

@@ -62,7 +62,7 @@ Partial Class PR_TwinPrimes
         Me.radNPrimes = New System.Windows.Forms.RadioButton()
         Me.btnGetTwinPrimes = New System.Windows.Forms.Button()
         Me.Label15 = New System.Windows.Forms.Label()
-        Me.rtbResults = New System.Windows.Forms.RichTextBox()
+        Me.rtbResults = New SelectSafeRichTextBox()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.primeDensityChart = New System.Windows.Forms.DataVisualization.Charting.Chart()
         Me.txtHidden = New System.Windows.Forms.TextBox()
