@@ -7,6 +7,7 @@ Public Class RT_SimplifyRoot
         txtRadicand.Text = "Enter Value"
         rtbStep1.Text = ""
         radSquareRoot.Checked = True            '   Picks the square root as the default root to simplify
+        nRoot = 2
         Dim p As Long
         ' Clears the shared arrays, which keep their contents across instances of the form.
         For p = 1 To 1000
@@ -28,8 +29,8 @@ Public Class RT_SimplifyRoot
     Public Const NUMLABELS As Long = 11
 
     ''' <summary>
-    ''' Shared, so the value outlives any one instance of the form. Only the radio buttons' Click
-    ''' handlers change it, while rootSign is picked from their Checked state.
+    ''' Shared, so the value outlives any one instance of the form. The radio buttons' Click
+    ''' handlers change it, and Load sets it back to 2 with the square root's check.
     ''' </summary>
     Public Shared nRoot As Long = 2
     ''' <summary>
@@ -74,6 +75,9 @@ Public Class RT_SimplifyRoot
                 If count < primes(n) Then Exit Sub
             Loop
         Next n
+        ' Reached only when a factor is above the prime table. The radicand is at most 100,109^2,
+        ' so what is left is a single prime: it is the last factor.
+        numStart(t) = count
     End Sub
 
     Private Sub btnGo_Click(sender As System.Object, e As System.EventArgs) Handles btnGo.Click
