@@ -80,7 +80,7 @@ Public Class BT_Pascal
         ' entries, so only entries with j <= i are ever read.
         For i = 0 To PASCALROWS
             For j = 0 To PASCALROWS
-                showValue(i, j) = 0
+                showValue(i, j) = 1
                 pascalValues(i, j) = CShort(zF.nCr(i, j))
                 pascalLabels(i, j) = i & "C" & j
             Next
@@ -110,6 +110,7 @@ Public Class BT_Pascal
         rtbExplain.Visible = False
 
         btnBinomialTheorem.Text = "Show Triangle as" & vbNewLine & "Binomial Coefficients"
+        showAllValues = 1
 
         ' Without this, first focus follows tab order through Panel1 into the first cell, rtb0C0.
         btnCloseForm.Select()
