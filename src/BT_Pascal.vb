@@ -36,6 +36,16 @@ Public Class BT_Pascal
     ''' </summary>
     Public Shared flipColor As Color = Color.Magenta
 
+    ''' <summary>
+    ''' The cells' handlers are added once, with the form: Load runs at every opening, and a
+    ''' handler added twice would flip a cell twice per click.
+    ''' </summary>
+    Public Sub New()
+        InitializeComponent()
+        ' routine to handle all RTB's
+        AddRTB_Handlers()
+    End Sub
+
     Private Sub BT_Pascal_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' highlight symbols - font size smaller and superscripted, regular
@@ -102,8 +112,6 @@ Public Class BT_Pascal
             End If
         Next
 
-        ' routine to handle all RTB's
-        AddRTB_Handlers()
         ResetColors()
 
         rtbExplain.Text = ""

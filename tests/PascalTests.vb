@@ -27,17 +27,33 @@ Public Class PascalTests
         End Using
     End Sub
 
+    ''' <summary>Opens the form modally, as Form1 does, runs the action in it, then closes it.</summary>
+    Private Shared Sub OpenAsDialog(form As Form, action As Action)
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   timer.Stop()
+                                   action()
+                                   form.Close()
+                               End Sub
+        timer.Start()
+        form.ShowDialog()
+    End Sub
+
     <Fact>
-    Public Sub ReopeningResetsTheBinomialButton()
-        Dim pascal As New BT_Pascal
-        pascal.Show()
-        pascal.btnBinomialTheorem.PerformClick()
-        Assert.Equal("8C4", pascal.rtb8C4.Text)
-        pascal.Close()
-        pascal = New BT_Pascal
-        pascal.Show()
-        pascal.btnBinomialTheorem.PerformClick()
-        Assert.Equal("8C4", pascal.rtb8C4.Text)
-        pascal.Close()
+    Public Sub ReopeningKeepsTheCellsAndTheBinomialButtonWorking()
+        Dim main As New Form1
+        Dim pascal As BT_Pascal = main.frmBT_Pascal
+        OpenAsDialog(pascal, Sub() pascal.btnBinomialTheorem.PerformClick())
+        Dim combination As String = "", label As String = ""
+        OpenAsDialog(pascal, Sub()
+                                 pascal.btnBinomialTheorem.PerformClick()
+                                 combination = pascal.rtb8C4.Text
+                                 pascal.btnShowValues.PerformClick()
+                                 ClickCell(pascal.rtb5C2)
+                                 label = pascal.rtb5C2.Text
+                             End Sub)
+        Assert.Equal("8C4", combination)
+        Assert.Equal("5C2", label)
+        main.Dispose()
     End Sub
 End Class
