@@ -15,7 +15,7 @@ Public Class PR_Factorization
         Dim startBold As Short = 0
         Dim startRegular As Short = 0
         Dim numb As Int64 = 1
-        Dim times(1000) As Int64
+        Dim times(MAXTOTALFACTORS) As Int64
         Dim num As Int64
         Dim pr As Short     'number of prime factors
         Dim indPr(1000) As Int64

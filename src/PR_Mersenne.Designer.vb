@@ -607,7 +607,7 @@ Partial Class PR_Mersenne
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(295, 20)
         Me.Label3.TabIndex = 148
-        Me.Label3.Text = "Generate Any of the First Nine Perfect Numbers"
+        Me.Label3.Text = "Generate Any of the First Twelve Perfect Numbers"
         Me.Label3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.Label3.UseCompatibleTextRendering = True
         '

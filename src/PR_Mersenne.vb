@@ -330,6 +330,8 @@ Public Class PR_Mersenne
     Private Sub btnCalcMn_Click(sender As System.Object, e As System.EventArgs) Handles btnCalcMn.Click
         Dim l1, l2, l3, l4 As Int16
         Dim dr As DialogResult
+        ' Cleared first, so a rejected n leaves nothing for Check if Prime to test.
+        mersenneNumber = 0
 
         ' Any text starting with "E" is taken as the "Enter Value" placeholder and treated as no
         ' entry.
@@ -415,8 +417,8 @@ Public Class PR_Mersenne
         Dim mPrime As BigInteger
         Dim i As Int64
 
-        ' Zero means Calculate has not run since load or since txtN was clicked, both of which
-        ' reset it.
+        ' Zero means no number is calculated: since load, since txtN was clicked, or since
+        ' Calculate last ran, up to its range checks; each of these resets it.
         If mersenneNumber < 1 Then
             dr = MessageBox.Show("Please complete Step 1 and Step 2 before proceeding to Step 3.", _
                                  "Steps Out of Order", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)

@@ -583,7 +583,7 @@ Partial Class PR_TwinPrimes
         Me.lblChart1.Name = "lblChart1"
         Me.lblChart1.Size = New System.Drawing.Size(91, 106)
         Me.lblChart1.TabIndex = 155
-        Me.lblChart1.Text = "Numbers of Primes and Twin Primes, in 1,000 Number Intervals"
+        Me.lblChart1.Text = "Numbers of Primes and Twin Primes, in 10,000 Number Intervals"
         Me.lblChart1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lblChart1.UseCompatibleTextRendering = True
         '

@@ -1,17 +1,12 @@
 Public Class PascalTests
-    Private Shared Sub ClickCell(cell As RichTextBox)
-        ' The cells' Click handlers are added in Load; OnClick raises the event as a mouse click does.
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(cell, {EventArgs.Empty})
-    End Sub
-
     <Fact>
     Public Sub FirstClickOnACellShowsItsLabel()
         Using pascal As New BT_Pascal
             pascal.Show()
             Assert.Equal("10", pascal.rtb5C2.Text)
-            ClickCell(pascal.rtb5C2)
+            RaiseClick(pascal.rtb5C2)
             Assert.Equal("5C2", pascal.rtb5C2.Text)
-            ClickCell(pascal.rtb5C2)
+            RaiseClick(pascal.rtb5C2)
             Assert.Equal("10", pascal.rtb5C2.Text)
         End Using
     End Sub
@@ -49,7 +44,7 @@ Public Class PascalTests
                                  pascal.btnBinomialTheorem.PerformClick()
                                  combination = pascal.rtb8C4.Text
                                  pascal.btnShowValues.PerformClick()
-                                 ClickCell(pascal.rtb5C2)
+                                 RaiseClick(pascal.rtb5C2)
                                  label = pascal.rtb5C2.Text
                              End Sub)
         Assert.Equal("8C4", combination)

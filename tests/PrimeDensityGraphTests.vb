@@ -1,10 +1,11 @@
 Public Class PrimeDensityGraphTests
     <Fact>
     Public Sub ShowGraphPlotsTheTableOfTheLastGo()
+        ' The table is built unshown: Mono's RichTextBox formats a shown box slowly.
         Using density As New PR_PrimeDensity
-            density.Show()
             density.txtK.Text = "1.08366"
-            density.btnShowResults.PerformClick()
+            RaiseClick(density.btnShowResults)
+            Assert.Contains("78,498", density.rtbResults.Text)
             Dim graph As PR_PrimeDensityGraph = density.frmPR_PrimeDensityGraph
             graph.Show()
             Dim columns As Double()() = {PR_PrimeDensity.Actual, PR_PrimeDensity.Gauss, PR_PrimeDensity.Legendre, PR_PrimeDensity.User}
