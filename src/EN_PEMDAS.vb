@@ -134,7 +134,9 @@ Public Class EN_PEMDAS
         End Try
 
         'Set whether using fractions or decimals
+        iError = 0
         Call SetFractionsOrDecimals()
+        If iError = 1 Then Exit Sub
 
         'Initialize
         rtbResults.Text = ""
@@ -172,8 +174,9 @@ Public Class EN_PEMDAS
         rtbResults.Text = rtbResults.Text & vbCrLf & "Solution:"
         nElement4 = rtbResults.TextLength
 
-        ' Three elements mean only "(" value ")" remain, a single number with nothing to evaluate.
-        If numPEM = 2 Then 'when there is no parentheses or some other problem with the entered expression
+        ' Three elements mean only "(" value ")" remain, a single number with nothing to evaluate;
+        ' fewer mean the expression held no number at all.
+        If numPEM <= 2 Then 'when there is no parentheses or some other problem with the entered expression
             rtbResults.Text = rtbResults.Text & vbCrLf & miniString(1)
         Else
 
@@ -193,6 +196,7 @@ Public Class EN_PEMDAS
 
             'Write the first line of the solution
             Call WritePEMDAS_Expression(miniString, numPEM, inputEqn, nRound)
+            rtbResults.Text = rtbResults.Text & vbCrLf & inputEqn
 
             'Count the number of left and right parentheses
             For i = 0 To numPEM
@@ -376,8 +380,9 @@ Public Class EN_PEMDAS
                     'Finalization of loop
                     For i = numPEM - 2 To 0 Step -1
                         ' A pair left around one value, such as "(" "17" ")", is collapsed to that
-                        ' value and one pair is counted off. The outer loop ends once the pair
-                        ' added around the whole input is gone and the result sits at index 0.
+                        ' value and one pair is counted off, one pair per pass so that each is
+                        ' written as a step. The outer loop ends once the pair added around the
+                        ' whole input is gone and the result sits at index 0.
                         If miniString(i) = "(" And miniString(i + 2) = ")" Then        'Remove end parentheses
                             miniString(i) = miniString(i + 1)
                             For j = i + 1 To numPEM - 2
@@ -389,6 +394,7 @@ Public Class EN_PEMDAS
 
                             initialParen = initialParen - 1         'Subtract a pair of parentheses
                             finalParen = finalParen - 1
+                            Exit For
                         End If
                     Next i
 
@@ -574,9 +580,9 @@ Public Class EN_PEMDAS
         'Put the string into a string vector.
         nChars = strFinal.Length - 1
         For j = 0 To nChars - 1
-            ' Spaces before "^", "(", "+" and "-" are dropped so a number token never takes in the
-            ' space before these signs.
-            If strFinal.Substring(j, 1) = " " And (strFinal.Substring(j + 1, 1) = "^" Or strFinal.Substring(j + 1, 1) = "(" Or strFinal.Substring(j + 1, 1) = "+" Or strFinal.Substring(j + 1, 1) = "-") Then
+            ' Spaces before "^", "(", ")", "+", "-", "*" and "/" are dropped so a number token never
+            ' takes in the space before these signs.
+            If strFinal.Substring(j, 1) = " " And (strFinal.Substring(j + 1, 1) = "^" Or strFinal.Substring(j + 1, 1) = "(" Or strFinal.Substring(j + 1, 1) = ")" Or strFinal.Substring(j + 1, 1) = "+" Or strFinal.Substring(j + 1, 1) = "-" Or strFinal.Substring(j + 1, 1) = "*" Or strFinal.Substring(j + 1, 1) = "/") Then
 
             Else
                 temp1 = temp1 & strFinal.Substring(j, 1)
@@ -603,9 +609,10 @@ Public Class EN_PEMDAS
                 strTemp = aTemp(j)
                 If j < nChars Then
                     c = 1
-                    ' A number runs over digits, points, spaces and slashes, so "6/3" and "4 1/2"
-                    ' are each read as one token at this stage.
-                    Do While zF.IsDigit(aTemp(j + c)) Or aTemp(j + c) = "." Or aTemp(j + c) = " " Or aTemp(j + c) = "/"
+                    ' A number runs over digits, points and spaces, and over one slash with a digit
+                    ' after it, so "6/3" and "4 1/2" are each read as one token at this stage, while
+                    ' the "/" of "8/(2+2)" and the second "/" of "64/4/2" stay division signs.
+                    Do While zF.IsDigit(aTemp(j + c)) Or aTemp(j + c) = "." Or aTemp(j + c) = " " Or (aTemp(j + c) = "/" AndAlso j + c < nChars AndAlso zF.IsDigit(aTemp(j + c + 1)) AndAlso Not strTemp.Contains("/"))
                         strTemp = strTemp & aTemp(j + c)
                         c = c + 1
                         If j + c > nChars Then
@@ -715,9 +722,9 @@ Public Class EN_PEMDAS
         For j = 1 To nChars - 2
             If miniString(j) = "" Then
                 Exit For
-            ElseIf (IsDigit(miniString(j).Substring(0, 1)) Or miniString(j).Substring(0, 1) = "." Or (miniString(j).Substring(0, 1) = "-" And miniString(j).Length > 1)) And miniString(j + 1) = "(" Then
-                ' Implicit multiplication: "2" followed by "(" becomes "2 * (" by shifting the
-                ' tail right by one.
+            ElseIf (IsDigit(miniString(j).Substring(0, 1)) Or miniString(j).Substring(0, 1) = "." Or (miniString(j).Substring(0, 1) = "-" And miniString(j).Length > 1) Or miniString(j) = ")") And miniString(j + 1) = "(" Then
+                ' Implicit multiplication: "2" or ")" followed by "(" becomes "2 * (" or ") * (" by
+                ' shifting the tail right by one.
                 For L = nChars - 2 To j + 2 Step -1
                     miniString(L) = miniString(L - 1)
                 Next
