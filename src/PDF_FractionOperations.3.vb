@@ -24,9 +24,9 @@ Partial Public Class PDF_FractionOperations
             grpA.Show()
             zF.WriteFraction(a, outString1, outString2)
             txtAstart.Text = outString2
-            txtAtop1.Text = CStr(aNum \ aDenom * aDenom)
+            txtAtop1.Text = CStr((aNum \ aDenom) * aDenom)
             txtAbottom1.Text = CStr(aDenom)
-            txtAtop2.Text = CStr(aNum - aNum \ aDenom * aDenom)
+            txtAtop2.Text = CStr(aNum - (aNum \ aDenom) * aDenom)
             txtAbottom2.Text = CStr(aDenom)
             txtAtop3.Text = CStr(aNum)
             txtAbottom3.Text = CStr(aDenom)
@@ -41,9 +41,9 @@ Partial Public Class PDF_FractionOperations
             grpB.Show()
             zF.WriteFraction(b, outString1, outString2)
             txtBstart.Text = outString2
-            txtBtop1.Text = CStr(bNum \ bDenom * bDenom)
+            txtBtop1.Text = CStr((bNum \ bDenom) * bDenom)
             txtBbottom1.Text = CStr(bDenom)
-            txtBtop2.Text = CStr(bNum - bNum \ bDenom * bDenom)
+            txtBtop2.Text = CStr(bNum - (bNum \ bDenom) * bDenom)
             txtBbottom2.Text = CStr(bDenom)
             txtBtop3.Text = CStr(bNum)
             txtBbottom3.Text = CStr(bDenom)
