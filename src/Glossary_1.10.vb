@@ -465,7 +465,7 @@ Partial Public Class Glossary_1
         Dim startItalic As Int16 = rtbDefinition.TextLength
         Dim startBoldface, exponent_1a As Int16
 
-        rtbDefinition.Text &= "a set of points such that a) the length of a segment from the center to the curve increases exponentially, and b) the segment is at a right angle to the curve at the point of intersection.  Also called the ""Equiangular Spiral""."
+        rtbDefinition.Text &= "a set of points such that a) the length of a segment from the center to the curve increases exponentially, and b) the segment meets the curve at the same angle at every point of intersection.  Also called the ""Equiangular Spiral""."
         rtbDefinition.Text &= vbNewLine & vbNewLine & "The primary polar form of a Logarithmic Spiral is:" & vbNewLine
         startBoldface = rtbDefinition.TextLength
 

@@ -100,7 +100,7 @@ Partial Public Class Glossary_1
         ' paragraph.
         Third = Me.rtbDefinition.TextLength
 
-        Me.rtbDefinition.Text &= ControlChars.CrLf & "In n dimensions, the the absolute value of a point or vector is the n-th root of the sum of the squares of its coordinates." & ControlChars.CrLf
+        Me.rtbDefinition.Text &= ControlChars.CrLf & "In n dimensions, the absolute value of a point or vector is the square root of the sum of the squares of its coordinates." & ControlChars.CrLf
 
         'FORMAT DOCUMENT:
 

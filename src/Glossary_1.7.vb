@@ -208,7 +208,7 @@ Partial Public Class Glossary_1
 
         rtbDefinition.Text &= vbCrLf & Chr(9) & "y  =  ( a + b ) sin " & Form1.theta & " - h sin [ ( a + b ) / b ] " & Form1.theta & vbCrLf
 
-        rtbDefinition.Text &= vbCrLf & vbCrLf & "Note that: if a = 0, the Epitrochoid becomes a circle of radius a." & vbCrLf
+        rtbDefinition.Text &= vbCrLf & vbCrLf & "Note that: if h = 0, the Epitrochoid becomes a circle of radius a + b." & vbCrLf
 
         ' EqnEnd is taken after the "Note that" line, not directly after the equations. The break
         ' shrunk at EqnEnd is therefore the one that opens the "if a = b" line.
@@ -385,7 +385,7 @@ Partial Public Class Glossary_1
         ' Line2End is the first of the two breaks after "y = |x|".
         Dim Line2End As Short = rtbDefinition.TextLength
 
-        rtbDefinition.Text &= vbCrLf & vbCrLf & vbTab & vbTab & vbTab & "y = sin x"
+        rtbDefinition.Text &= vbCrLf & vbCrLf & vbTab & vbTab & vbTab & "y = cos x"
 
         rtbDefinition.SelectAll()   '   select the whole text
         rtbDefinition.SelectionFont = Definition_Font   '   make everything normal

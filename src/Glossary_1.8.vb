@@ -250,7 +250,7 @@ Partial Public Class Glossary_1
 		' the next sentence.
 		Dim ThisNullPos3 As Short = rtbDefinition.TextLength
 
-		rtbDefinition.Text &= Form1.gamma & "  has no exact decimal value; it is a transcendental number.  See the module on """
+		rtbDefinition.Text &= Form1.gamma & "  has no known exact value; it is not known whether it is irrational.  See the module on """
 		' This is taken after the opening quote has been appended, so ThisNullPos4 lands on the
 		' gamma that follows it and not on the quote.
 		Dim ThisNullPos4 As Short = rtbDefinition.TextLength

@@ -373,7 +373,7 @@ Partial Public Class Glossary_2
         sLength = rtbDefinition.TextLength
 
         rtbDefinition.Text += "an ordered set of values, each of which is the sum of values in the sequence." + vbCrLf + vbCrLf + "There are many kinds of series, including those covered in this app, like arithmetic, geometric, and harmonic sequences."
-        rtbDefinition.Text += vbCrLf + vbCrLf + "Example:  The series  1  +  1/2  +  1/4  +  1/8  +  ...  =  1   is an example of an infinite series that converges to a finite value."
+        rtbDefinition.Text += vbCrLf + vbCrLf + "Example:  The series  1  +  1/2  +  1/4  +  1/8  +  ...  =  2   is an example of an infinite series that converges to a finite value."
         rtbDefinition.SelectAll()
         rtbDefinition.SelectionFont = Definition_Font
         rtbDefinition.Select(0, sLength)
