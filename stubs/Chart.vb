@@ -149,7 +149,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
 
                 Dim slot As Single = plot.Width / Math.Max(1, nMax)
                 Dim every As Integer = If(area.AxisX.LabelStyle.Interval > 0, CInt(area.AxisX.LabelStyle.Interval), Math.Max(1, nMax \ 8))
-                Dim legendY As Integer = plot.Top
+                Dim legendY As Integer = plot.Top, labelRight As Single = 0
                 For k As Integer = 0 To Series.Count - 1
                     Dim s As Series = Series(k)
                     Dim c As Color = If(s.Color.IsEmpty, palette(k Mod palette.Length), s.Color)
@@ -160,7 +160,11 @@ Namespace System.Windows.Forms.DataVisualization.Charting
                         If k = 0 AndAlso i Mod every = 0 Then
                             Dim x As Object = s.Points(i).XValue
                             Dim label As String = If(TypeOf x Is String, CStr(x), CDbl(x).ToString(area.AxisX.LabelStyle.Format))
-                            g.DrawString(label, font, Brushes.Black, plot.Left + i * slot, plot.Bottom + 2)
+                            ' A label that would overlap the one before it is left out.
+                            If plot.Left + i * slot >= labelRight Then
+                                g.DrawString(label, font, Brushes.Black, plot.Left + i * slot, plot.Bottom + 2)
+                                labelRight = plot.Left + i * slot + g.MeasureString(label, font).Width + 4
+                            End If
                         End If
                     Next
                     Using brush As New SolidBrush(c), pen As New Pen(c, Math.Max(1, s.BorderWidth))
