@@ -277,7 +277,8 @@ Public Class BT_Pascal
     End Sub
 
     ''' <summary>
-    ''' Uses the cached pascalValues rather than calling nCr again. It does not change showValue.
+    ''' Uses the cached pascalValues rather than calling nCr again, and marks each cell as showing
+    ''' its value in showValue.
     ''' </summary>
     Private Sub ShowValues()
         Dim i As Short
@@ -288,6 +289,7 @@ Public Class BT_Pascal
                 i = CShort(rtb.Tag.ToString().Substring(0, 1))
                 j = CShort(rtb.Tag.ToString().Substring(1, 1))
                 rtb.Text = CStr(pascalValues(i, j))
+                showValue(i, j) = 1
                 rtb.SelectAll()
                 rtb.SelectionFont = New Font("Cambria", 12, FontStyle.Regular)
                 rtb.SelectionCharOffset = 0
@@ -310,6 +312,7 @@ Public Class BT_Pascal
                 i = CShort(rtb.Tag.ToString().Substring(0, 1))
                 j = CShort(rtb.Tag.ToString().Substring(1, 1))
                 rtb.Text = pascalLabels(i, j)
+                showValue(i, j) = 0
                 rtb.Select(0, 1)
                 rtb.SelectionFont = New Font("Cambria", 9, FontStyle.Regular)
                 rtb.SelectionCharOffset = -1

@@ -51,4 +51,18 @@ Public Class PascalTests
         Assert.Equal("5C2", label)
         main.Dispose()
     End Sub
+
+    <Fact>
+    Public Sub AClickAfterShowingAllFlipsWhatTheCellShows()
+        Using pascal As New BT_Pascal
+            pascal.Show()
+            RaiseClick(pascal.rtb8C4)
+            pascal.btnShowValues.PerformClick()
+            RaiseClick(pascal.rtb8C4)
+            Assert.Equal("8C4", pascal.rtb8C4.Text)
+            pascal.btnShowCombos.PerformClick()
+            RaiseClick(pascal.rtb4C2)
+            Assert.Equal("6", pascal.rtb4C2.Text)
+        End Using
+    End Sub
 End Class
