@@ -706,11 +706,18 @@ Public Class EN_PEMDAS
                 Exit For
             Else
                 ' A "-" after an operator or "(" is a sign. The "-" already written is overwritten
-                ' by that sign joined to the number, so "-", "-", "6" becomes "-", "-6".
+                ' by that sign joined to the number, so "-", "-", "6" becomes "-", "-6". Before a
+                ' "(" the sign negates the bracket: "-", "(" becomes "-1", "*", "(".
                 If miniStringTemp(j - 1) = "-" And (miniStringTemp(j - 2) = "*" Or miniStringTemp(j - 2) = "/" Or miniStringTemp(j - 2) = "+" Or miniStringTemp(j - 2) = "-" Or miniStringTemp(j - 2) = "(") Then
                     i = i - 1
                     miniString(i) = miniStringTemp(j - 1) & miniStringTemp(j)
                     i = i + 1
+                    If miniStringTemp(j) = "(" Then
+                        miniString(i - 1) = "-1"
+                        miniString(i) = "*"
+                        miniString(i + 1) = "("
+                        i = i + 2
+                    End If
                 Else
                     miniString(i) = miniStringTemp(j)
                     i = i + 1

@@ -50,4 +50,10 @@ Public Class PemdasTests
         Assert.Equal("19", Solve("(17+2)").Last())
         Assert.Equal("72", Solve("((18*4))").Last())
     End Sub
+
+    <Fact>
+    Public Sub AMinusSignBeforeABracketNegatesIt()
+        Assert.Equal("-5", Solve("-(2+3)").Last())
+        Assert.Equal("6", Solve("4 - -(2)").Last())
+    End Sub
 End Class
