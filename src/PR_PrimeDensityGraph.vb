@@ -11,10 +11,10 @@ Public Class PR_PrimeDensityGraph
                 .Color = colors(s)
                 .Points.Clear()
                 For i As Integer = 0 To PR_PrimeDensity.NLINES
-                    ' Your Estimate has no value where k equals ln n: that point is left out.
-                    If Not Double.IsNaN(columns(s)(i)) AndAlso Not Double.IsInfinity(columns(s)(i)) Then
-                        .Points.AddXY("10^" & (i + 1), columns(s)(i))
-                    End If
+                    ' Your Estimate has no value where k equals ln n: that point is an empty point,
+                    ' so the points after it stay at their own powers of ten.
+                    Dim empty As Boolean = Double.IsNaN(columns(s)(i)) OrElse Double.IsInfinity(columns(s)(i))
+                    .Points(.Points.AddXY("10^" & (i + 1), If(empty, 0, columns(s)(i)))).IsEmpty = empty
                 Next i
             End With
         Next s

@@ -1,7 +1,8 @@
 ' STAND-IN for System.Windows.Forms.DataVisualization.Charting (Chart), whose Mono build throws
 ' NotImplementedException in BeginInit. It holds only the members this program's windows call,
 ' keeps the points they add and draws them plainly: columns for Column, a polyline for Spline or
-' Line, each series in its colour, the axis titles and a few labels. Points are placed by index.
+' Line, each series in its colour, the axis titles and a few labels. Points are placed by index;
+' an empty point is left out. A legend takes the right-hand 30 % of the chart, outside the plot.
 Imports System.ComponentModel
 
 Namespace System.Windows.Forms.DataVisualization.Charting
@@ -73,6 +74,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
     Public Class DataPoint
         Public Property XValue As Object
         Public Property YValues As Double()
+        Public Property IsEmpty As Boolean
     End Class
 
     Public Class DataPointCollection
@@ -125,13 +127,14 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             If ChartAreas.Count = 0 Then Return
             Dim g As Graphics = e.Graphics
             Dim area As ChartArea = ChartAreas(0)
-            Dim plot As New Rectangle(60, 10, Math.Max(10, Width - 80), Math.Max(10, Height - 60))
+            Dim legendWidth As Integer = If(Legends.Count > 0 AndAlso Series.Exists(Function(s) s.IsVisibleInLegend), Width * 3 \ 10, 0)
+            Dim plot As New Rectangle(60, 10, Math.Max(10, Width - 80 - legendWidth), Math.Max(10, Height - 60))
 
             ' The y range: the axis's own limits where set, else 0 to the largest value.
             Dim yMin As Double = 0, yMax As Double = 0, nMax As Integer = 0
             For Each s As Series In Series
                 nMax = Math.Max(nMax, s.Points.Count)
-                For Each p As DataPoint In s.Points
+                For Each p As DataPoint In s.Points.FindAll(Function(x) Not x.IsEmpty)
                     yMin = Math.Min(yMin, p.YValues(0)) : yMax = Math.Max(yMax, p.YValues(0))
                 Next
             Next
@@ -172,11 +175,13 @@ Namespace System.Windows.Forms.DataVisualization.Charting
                             For Each p As PointF In pts
                                 g.FillRectangle(brush, p.X - slot * 0.4F, Math.Min(p.Y, plot.Bottom), slot * 0.8F, Math.Abs(plot.Bottom - p.Y))
                             Next
-                        ElseIf pts.Count > 1 Then
-                            g.DrawLines(pen, pts.ToArray())
+                        Else
+                            For i As Integer = 1 To pts.Count - 1
+                                If Not s.Points(i - 1).IsEmpty AndAlso Not s.Points(i).IsEmpty Then g.DrawLine(pen, pts(i - 1), pts(i))
+                            Next
                         End If
-                        If s.IsVisibleInLegend AndAlso Legends.Count > 0 Then
-                            g.DrawString(s.Name, font, brush, plot.Right - 110, legendY)
+                        If s.IsVisibleInLegend AndAlso legendWidth > 0 Then
+                            g.DrawString(s.Name, font, brush, Width - legendWidth, legendY)
                             legendY += 12
                         End If
                     End Using

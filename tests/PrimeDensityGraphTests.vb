@@ -20,4 +20,19 @@ Public Class PrimeDensityGraphTests
             graph.Close()
         End Using
     End Sub
+
+    <Fact>
+    Public Sub AnEstimateWithoutAValueKeepsTheOtherPointsInPlace()
+        Using density As New PR_PrimeDensity
+            density.txtK.Text = "2.302585092994046"
+            RaiseClick(density.btnShowResults)
+            Dim graph As PR_PrimeDensityGraph = density.frmPR_PrimeDensityGraph
+            graph.Show()
+            Dim points = graph.densityChart.Series("Your Estimate").Points
+            Assert.Equal(23, points.Count)
+            Assert.True(points(0).IsEmpty)
+            Assert.Equal(PR_PrimeDensity.User(1), points(1).YValues(0))
+            graph.Close()
+        End Using
+    End Sub
 End Class
