@@ -70,7 +70,7 @@ Partial Class Form1
         '
         Me.btnPR.Location = New System.Drawing.Point(99, 142)
         Me.btnPR.Name = "btnPR"
-        Me.btnPR.Size = New System.Drawing.Size(160, 24)
+        Me.btnPR.Size = New System.Drawing.Size(320, 24)
         Me.btnPR.TabIndex = 2
         Me.btnPR.Text = "Prime Numbers"
         Me.btnPR.UseCompatibleTextRendering = True
@@ -90,7 +90,7 @@ Partial Class Form1
         '
         Me.btnRT.Location = New System.Drawing.Point(99, 242)
         Me.btnRT.Name = "btnRT"
-        Me.btnRT.Size = New System.Drawing.Size(160, 24)
+        Me.btnRT.Size = New System.Drawing.Size(320, 24)
         Me.btnRT.TabIndex = 4
         Me.btnRT.Text = "Roots and Radicals"
         Me.btnRT.UseCompatibleTextRendering = True
@@ -110,7 +110,7 @@ Partial Class Form1
         '
         Me.btnBT_Pascal.Location = New System.Drawing.Point(99, 342)
         Me.btnBT_Pascal.Name = "btnBT_Pascal"
-        Me.btnBT_Pascal.Size = New System.Drawing.Size(160, 24)
+        Me.btnBT_Pascal.Size = New System.Drawing.Size(320, 24)
         Me.btnBT_Pascal.TabIndex = 6
         Me.btnBT_Pascal.Text = "Pascal's Triangle"
         Me.btnBT_Pascal.UseCompatibleTextRendering = True
@@ -130,7 +130,7 @@ Partial Class Form1
         '
         Me.btnEN_PEMDAS.Location = New System.Drawing.Point(99, 442)
         Me.btnEN_PEMDAS.Name = "btnEN_PEMDAS"
-        Me.btnEN_PEMDAS.Size = New System.Drawing.Size(160, 24)
+        Me.btnEN_PEMDAS.Size = New System.Drawing.Size(320, 24)
         Me.btnEN_PEMDAS.TabIndex = 8
         Me.btnEN_PEMDAS.Text = "Order of Operations (PEMDAS)"
         Me.btnEN_PEMDAS.UseCompatibleTextRendering = True
@@ -150,7 +150,7 @@ Partial Class Form1
         '
         Me.btnGL.Location = New System.Drawing.Point(99, 542)
         Me.btnGL.Name = "btnGL"
-        Me.btnGL.Size = New System.Drawing.Size(160, 24)
+        Me.btnGL.Size = New System.Drawing.Size(320, 24)
         Me.btnGL.TabIndex = 10
         Me.btnGL.Text = "Greatest Common Factor and Least Common Multiple"
         Me.btnGL.UseCompatibleTextRendering = True
@@ -168,9 +168,9 @@ Partial Class Form1
         '
         'btnNT_Divisibility
         '
-        Me.btnNT_Divisibility.Location = New System.Drawing.Point(382, 142)
+        Me.btnNT_Divisibility.Location = New System.Drawing.Point(500, 142)
         Me.btnNT_Divisibility.Name = "btnNT_Divisibility"
-        Me.btnNT_Divisibility.Size = New System.Drawing.Size(160, 24)
+        Me.btnNT_Divisibility.Size = New System.Drawing.Size(320, 24)
         Me.btnNT_Divisibility.TabIndex = 12
         Me.btnNT_Divisibility.Text = "Divisibility Tests for Positive Integers"
         Me.btnNT_Divisibility.UseCompatibleTextRendering = True
@@ -180,7 +180,7 @@ Partial Class Form1
         '
         Me.lblNT_Divisibility.AutoSize = True
         Me.lblNT_Divisibility.ForeColor = System.Drawing.Color.Black
-        Me.lblNT_Divisibility.Location = New System.Drawing.Point(403, 169)
+        Me.lblNT_Divisibility.Location = New System.Drawing.Point(521, 169)
         Me.lblNT_Divisibility.Name = "lblNT_Divisibility"
         Me.lblNT_Divisibility.TabIndex = 13
         Me.lblNT_Divisibility.Text = "Test a number for divisibility by 2 to 20"
@@ -188,9 +188,9 @@ Partial Class Form1
         '
         'btnPDF_FractionOperations
         '
-        Me.btnPDF_FractionOperations.Location = New System.Drawing.Point(382, 242)
+        Me.btnPDF_FractionOperations.Location = New System.Drawing.Point(500, 242)
         Me.btnPDF_FractionOperations.Name = "btnPDF_FractionOperations"
-        Me.btnPDF_FractionOperations.Size = New System.Drawing.Size(160, 24)
+        Me.btnPDF_FractionOperations.Size = New System.Drawing.Size(320, 24)
         Me.btnPDF_FractionOperations.TabIndex = 14
         Me.btnPDF_FractionOperations.Text = "Operations with Fractions"
         Me.btnPDF_FractionOperations.UseCompatibleTextRendering = True
@@ -200,7 +200,7 @@ Partial Class Form1
         '
         Me.lblPDF_FractionOperations.AutoSize = True
         Me.lblPDF_FractionOperations.ForeColor = System.Drawing.Color.Black
-        Me.lblPDF_FractionOperations.Location = New System.Drawing.Point(403, 269)
+        Me.lblPDF_FractionOperations.Location = New System.Drawing.Point(521, 269)
         Me.lblPDF_FractionOperations.Name = "lblPDF_FractionOperations"
         Me.lblPDF_FractionOperations.TabIndex = 15
         Me.lblPDF_FractionOperations.Text = "Add, subtract, multiply and divide fractions"
@@ -208,9 +208,9 @@ Partial Class Form1
         '
         'btnPDF_ConversionTable
         '
-        Me.btnPDF_ConversionTable.Location = New System.Drawing.Point(382, 342)
+        Me.btnPDF_ConversionTable.Location = New System.Drawing.Point(500, 342)
         Me.btnPDF_ConversionTable.Name = "btnPDF_ConversionTable"
-        Me.btnPDF_ConversionTable.Size = New System.Drawing.Size(160, 24)
+        Me.btnPDF_ConversionTable.Size = New System.Drawing.Size(320, 24)
         Me.btnPDF_ConversionTable.TabIndex = 16
         Me.btnPDF_ConversionTable.Text = "Conversion Table"
         Me.btnPDF_ConversionTable.UseCompatibleTextRendering = True
@@ -220,7 +220,7 @@ Partial Class Form1
         '
         Me.lblPDF_ConversionTable.AutoSize = True
         Me.lblPDF_ConversionTable.ForeColor = System.Drawing.Color.Black
-        Me.lblPDF_ConversionTable.Location = New System.Drawing.Point(403, 369)
+        Me.lblPDF_ConversionTable.Location = New System.Drawing.Point(521, 369)
         Me.lblPDF_ConversionTable.Name = "lblPDF_ConversionTable"
         Me.lblPDF_ConversionTable.TabIndex = 17
         Me.lblPDF_ConversionTable.Text = "Common fractions as decimals and percents"
@@ -228,9 +228,9 @@ Partial Class Form1
         '
         'btnGlossary
         '
-        Me.btnGlossary.Location = New System.Drawing.Point(382, 442)
+        Me.btnGlossary.Location = New System.Drawing.Point(500, 442)
         Me.btnGlossary.Name = "btnGlossary"
-        Me.btnGlossary.Size = New System.Drawing.Size(160, 24)
+        Me.btnGlossary.Size = New System.Drawing.Size(320, 24)
         Me.btnGlossary.TabIndex = 18
         Me.btnGlossary.Text = "Glossary"
         Me.btnGlossary.UseCompatibleTextRendering = True
@@ -240,7 +240,7 @@ Partial Class Form1
         '
         Me.lblGlossary.AutoSize = True
         Me.lblGlossary.ForeColor = System.Drawing.Color.Black
-        Me.lblGlossary.Location = New System.Drawing.Point(403, 469)
+        Me.lblGlossary.Location = New System.Drawing.Point(521, 469)
         Me.lblGlossary.Name = "lblGlossary"
         Me.lblGlossary.TabIndex = 19
         Me.lblGlossary.Text = "Definitions of terms from A to Z"
@@ -248,9 +248,9 @@ Partial Class Form1
         '
         'btnCredits
         '
-        Me.btnCredits.Location = New System.Drawing.Point(382, 542)
+        Me.btnCredits.Location = New System.Drawing.Point(500, 542)
         Me.btnCredits.Name = "btnCredits"
-        Me.btnCredits.Size = New System.Drawing.Size(160, 24)
+        Me.btnCredits.Size = New System.Drawing.Size(320, 24)
         Me.btnCredits.TabIndex = 20
         Me.btnCredits.Text = "Credits"
         Me.btnCredits.UseCompatibleTextRendering = True
@@ -260,7 +260,7 @@ Partial Class Form1
         '
         Me.lblCredits.AutoSize = True
         Me.lblCredits.ForeColor = System.Drawing.Color.Black
-        Me.lblCredits.Location = New System.Drawing.Point(403, 569)
+        Me.lblCredits.Location = New System.Drawing.Point(521, 569)
         Me.lblCredits.Name = "lblCredits"
         Me.lblCredits.TabIndex = 21
         Me.lblCredits.Text = "Who made this program"
