@@ -32,14 +32,18 @@ Public Class GL
 
         NumString = Split(NumberString, ",")
 
-        ' TE is one less than the number of entries. zValues holds only indices 0 to 20, so a 22nd
-        ' number raises IndexOutOfRangeException.
+        ' TE is one less than the number of entries. zValues is sized to hold every entry.
+        ReDim zValues(UBound(NumString))
         zValues(0) = UBound(NumString)
         TE = zValues(0)
         For D = 0 To UBound(NumString)
-            ' CDbl throws on any entry that is not a number, so the default "Enter Values" text, a
-            ' blank entry or a trailing comma stops the click. Math.Round uses banker's rounding,
+            ' An entry that is not a number, such as the default "Enter Values" text, a
+            ' blank entry or a trailing comma, stops the click with a message. Math.Round uses banker's rounding,
             ' so 2.5 becomes 2.
+            If Not IsNumeric(Trim(NumString(D))) Then
+                MessageBox.Show("Please enter numbers separated by commas.", "Input", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Exit Sub
+            End If
             zValues(D) = Math.Round(CDbl(Trim(NumString(D))))
         Next              'Place numbers into array
 

@@ -42,4 +42,24 @@ Public Class GLTests
             gl.rtbResults.SelectionFont = New Font("Cambria", 10)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub TwentyTwoValuesAreAllFactored()
+        Using gl As New GL
+            gl.Show()
+            gl.radGCF.Checked = True
+            Assert.Matches("GCF =[^\n]*=\s+6\b", RunGL(gl, String.Join(", ", Enumerable.Repeat("6", 22))))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AnEntryThatIsNotANumberAsksForNumbers()
+        Using gl As New GL
+            gl.Show()
+            Assert.Equal({"Input", "Input"}, CaptionsShownBy(Sub()
+                                                                 RunGL(gl, "Enter Values")
+                                                                 RunGL(gl, "12, 18,")
+                                                             End Sub))
+        End Using
+    End Sub
 End Class
