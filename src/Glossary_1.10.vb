@@ -234,8 +234,8 @@ Partial Public Class Glossary_1
         rtbDefinition.Text &= vbNewLine & vbNewLine & "The primary polar form of a Limacon is:" & vbNewLine
         startBoldface = rtbDefinition.TextLength
 
-        ' Without a trailing newline here, lineSegment lands on the first of the next two newlines
-        ' rather than on the blank line itself.
+        ' No newline ends this equation, so lineSegment is the newline that ends it, and the blank
+        ' line is the newline after it.
         rtbDefinition.Text &= vbNewLine & vbTab & "r  =  b + 2 a cos " & Form1.theta
         lineSegment = rtbDefinition.TextLength
 
@@ -254,7 +254,7 @@ Partial Public Class Glossary_1
         rtbDefinition.Select(startBoldface, 1)  ' select the first half line
         rtbDefinition.SelectionFont = HalfLine_Font
 
-        rtbDefinition.Select(lineSegment, 1)  ' select the second half line
+        rtbDefinition.Select(lineSegment + 1, 1)  ' select the second half line
         rtbDefinition.SelectionFont = HalfLine_Font
 
         rtbDefinition.Select(finalLineSegment, 1)  ' select the last half line
@@ -470,7 +470,7 @@ Partial Public Class Glossary_1
         startBoldface = rtbDefinition.TextLength
 
         ' No newline is appended after this equation, so exponent_1a is the first of the two
-        ' newlines that follow.
+        ' newlines that follow, and the blank line is the second.
         rtbDefinition.Text &= vbNewLine & vbTab & "r  =  a e b" & Form1.theta
         exponent_1a = rtbDefinition.TextLength
 
@@ -492,7 +492,7 @@ Partial Public Class Glossary_1
         rtbDefinition.SelectionFont = Exponent_Font6
         rtbDefinition.SelectionCharOffset = Exponent_Offset
 
-        rtbDefinition.Select(exponent_1a, 1)  ' select the second half line
+        rtbDefinition.Select(exponent_1a + 1, 1)  ' select the second half line
         rtbDefinition.SelectionFont = HalfLine_Font
 
         btnCloseForm.Select()
