@@ -550,9 +550,10 @@ Partial Public Class Glossary_1
 
         rtbDefinition.Text &= "the limiting value of  ( 1 + 1/n )n."
         ' Taken just after "( 1 + 1/n )n.". -1 is the ".", -2 is the n that is raised as the
-        ' exponent, and the marker itself is the "e" that starts the next sentence.
+        ' exponent, and +2 skips the two newlines appended next and lands on the "e" that starts
+        ' the next sentence.
         rtbPowerMarker = rtbDefinition.TextLength
-        rtbDefinition.Text &= "e has no exact decimal value.  It is a transcendental number."
+        rtbDefinition.Text &= ControlChars.NewLine & ControlChars.NewLine & "e has no exact decimal value.  It is a transcendental number."
         ' +2 skips the two newlines appended next, one character each, and lands on the "e" that
         ' starts "e is the basis".
         rtbSimpleMarker2 = rtbDefinition.TextLength
@@ -573,14 +574,14 @@ Partial Public Class Glossary_1
         rtbDefinition.SelectionCharOffset = Exponent_Offset
 
         ' Italicizes the leading "e" of "e has no exact decimal value".
-        rtbDefinition.Select(rtbPowerMarker, 1)
+        rtbDefinition.Select(rtbPowerMarker + 2, 1)
         rtbDefinition.SelectionFont = Definition_PL_ItalicFont
 
         ' Italicizes the leading "e" of "e is the basis".
         rtbDefinition.Select(rtbSimpleMarker2 + 2, 1)
         rtbDefinition.SelectionFont = Definition_PL_ItalicFont
 
-        rtbDefinition.Select(rtbSimpleMarker3 - 2, 1)
+        rtbDefinition.Select(rtbSimpleMarker3 - 3, 1)
         rtbDefinition.SelectionFont = Definition_PL_ItalicFont
 
         btnCloseForm.Select()                       'This removes any highlighted text from the user's view.
@@ -637,8 +638,8 @@ Partial Public Class Glossary_1
         rtbSimpleMarker = rtbDefinition.TextLength
 
         rtbDefinition.Text &= "a method for solving simutaneous equations.  The steps provided here are for two equations in two unknowns (variables), but the method extends to more equations in more unknowns by repeating the process until all variables have been solved."
-        rtbLinearMarker = rtbDefinition.TextLength                                                          '===========
         rtbDefinition.Text &= ControlChars.NewLine
+        rtbLinearMarker = rtbDefinition.TextLength                                                          '===========
         '===========
         rtbDefinition.Text &= ControlChars.NewLine & "Step 1. Put both equations in standard form ( Ax + By = C )." & ControlChars.NewLine
         ' Each step text ends with a NewLine before its marker is taken. The marked character is
