@@ -165,7 +165,7 @@ Partial Public Class Glossary_2
         ' Definition_BoldFont. The other phi symbols below get the PL font for the same reason.
         rtbDefinition.SelectionFont = Definition_PL_BoldFont
 
-        rtbDefinition.Select(L3First - 4, 1)
+        rtbDefinition.Select(L3First - 5, 1)
         rtbDefinition.SelectionFont = Definition_PL_Font
 
         ' These are the two breaks right after "is:", which form the half-height gap above the
