@@ -729,10 +729,6 @@ Partial Public Class Glossary_2
         rtbDefinition.Select(pi_Pos, 1)     '"pi" in text
         rtbDefinition.SelectionFont = Glossary_2.Definition_PL_Font
 
-        rtbDefinition.Select(pi_Pos + 6, 1)
-        ' The 6 counts from pi_Pos across "." and the two breaks into the next sentence.
-        rtbDefinition.SelectionFont = Glossary_2.Definition_PL_ItalicFont
-
         btnCloseForm.Select()
 
     End Sub
