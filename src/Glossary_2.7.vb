@@ -458,6 +458,7 @@ Partial Public Class Glossary_2
     Me.rtbDefinition.Select(CInt(iParam2) + 21, 1)
     Me.rtbDefinition.SelectionFont = Exponent_Font6
     Me.rtbDefinition.SelectionCharOffset = Exponent_Offset
+    Me.btnCloseForm.Select()
   End Sub
 
   Private Sub lblXaxis_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblXaxis.Click
