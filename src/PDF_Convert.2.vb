@@ -265,7 +265,13 @@ Partial Public Class PDF_Convert
         End If
 
 
-        If chkDivide.Checked Then
+        If chkDivide.Checked AndAlso bNum = 0 Then
+            Call MessageBox.Show("Division by zero is undefined.  Please enter a non-zero value of ""b"".",
+                                  "Data Entry Error",
+                                   MessageBoxButtons.OK,
+                                   MessageBoxIcon.Error)
+            txtB.Select()
+        ElseIf chkDivide.Checked Then
             pnlDiv.Show()
             txtDivTop1.Text = RF(aNum, 0)
             txtDivBottom1.Text = RF(aDenom, 0)
