@@ -216,7 +216,12 @@ Partial Public Class PDF_FractionOperations
             End If
         End If
 
-        If chkDivide.Checked Then
+        If chkDivide.Checked AndAlso bNum = 0 Then
+            MessageBox.Show("Division by zero is not defined.  " & _
+            "Please enter a value of ""b"" that is not zero.", "Data Entry Error", _
+            MessageBoxButtons.OK, MessageBoxIcon.Error)
+            txtB.Select()
+        ElseIf chkDivide.Checked Then
             pnlDiv.Show()
             txtDivTop1.Text = RF(aNum, 0)
             txtDivBottom1.Text = RF(aDenom, 0)

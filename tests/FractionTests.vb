@@ -33,4 +33,13 @@ Public Class FractionTests
         Assert.Equal({"8/4", "3/4", "11/4"}, {Fraction(f.txtBtop1, f.txtBbottom1), Fraction(f.txtBtop2, f.txtBbottom2), Fraction(f.txtBtop3, f.txtBbottom3)})
         f.Close()
     End Sub
+
+    <Fact>
+    Public Sub DividingByZeroIsRefusedAndTheOtherOperationsStay()
+        Dim f As PDF_FractionOperations = Nothing
+        Assert.Equal({"Data Entry Error"}, CaptionsShownBy(Sub() f = Operate("2/3", "0")))
+        Assert.Equal("2/3", Fraction(f.txtAddTop10, f.txtAddBottom10))
+        Assert.False(f.pnlDiv.Visible)
+        f.Close()
+    End Sub
 End Class
