@@ -1022,7 +1022,7 @@ doneGCF:
             Case 1 : vbPrintForm.PrintAction = Drawing.Printing.PrintAction.PrintToPreview
             Case 2 : result = MessageBox.Show("Print to file option is not currently active.  " & _
                     "Please select another option.", "Non-Numerical Parameter", MessageBoxButtons.OK, _
-                    MessageBoxIcon.Exclamation)
+                    MessageBoxIcon.Exclamation) : Exit Sub
         End Select
         Select Case Form1.printOrientation
             Case 0 : vbPrintForm.PrinterSettings.DefaultPageSettings.Landscape = False
@@ -1418,15 +1418,15 @@ doneGCF:
 
     ' Purpose: To return number of elapsed seconds since midnight.
     Public Function iNow() As Integer
-        ' The digits of the long time string are packed into one number and split back by place
-        ' value. With "2:05:07 PM" the digits give 20507: nMin holds 2 hours, nSec 5 minutes and
-        ' nHour 7 seconds. The result is 2*3600 + 5*60 + 7 = 7507.
+        ' The digits of the 24-hour time string are packed into one number and split back by place
+        ' value. With "140507" the digits give 140507: nMin holds 14 hours, nSec 5 minutes and
+        ' nHour 7 seconds. The result is 14*3600 + 5*60 + 7 = 50707.
         Dim nHour, nMin, nSec, h As Integer
         Dim iNow1 As String = ""
         Dim sNum As String = ""
-        iNow1 = System.DateTime.Now.ToLongTimeString
+        iNow1 = System.DateTime.Now.ToString("HHmmss")
 
-        For h = 0 To iNow1.Length - 3
+        For h = 0 To iNow1.Length - 1
             If Char.IsDigit(iNow1.Substring(h)) Then sNum = sNum & iNow1(h)
         Next h
 
