@@ -871,7 +871,7 @@ doneGCF:
     Public Sub RootFractionSimplify(ByVal inputValue As Double, ByRef rootString As String, _
                 ByRef rootPresent As Short)
         Dim N0 As Integer
-        Dim love(2) As Long
+        Dim gcfValues(2) As Long
         Dim CoefRoot1, NumerCoef, GCF1 As Long
         Dim CoefRoot2, DenomCoef, GCF2 As Long
         Dim F1 As Long
@@ -887,11 +887,11 @@ doneGCF:
         Next N0
         NumerCoef = NumerCoef * F1
         RootRedux(NumerCoef, CoefRoot1, CoefRoot2)
-        ' love has three slots. love(2) stays 0 and GCF skips zeros, so only the two values set
-        ' here count.
-        love(0) = CoefRoot1
-        love(1) = F1
-        GCF(love, GCF1)
+        ' gcfValues has three slots. gcfValues(2) stays 0 and GCF skips zeros, so only the two
+        ' values set here count.
+        gcfValues(0) = CoefRoot1
+        gcfValues(1) = F1
+        GCF(gcfValues, GCF1)
         CoefRoot1 = CoefRoot1 / GCF1
         F1 = F1 / GCF1
         If F1 = 1 Then
@@ -1419,8 +1419,8 @@ doneGCF:
     ' Purpose: To return number of elapsed seconds since midnight.
     Public Function iNow() As Integer
         ' The digits of the 24-hour time string are packed into one number and split back by place
-        ' value. With "140507" the digits give 140507: nMin holds 14 hours, nSec 5 minutes and
-        ' nHour 7 seconds. The result is 14*3600 + 5*60 + 7 = 50707.
+        ' value. With "140507" the digits give 140507: nHour holds 14, nMin 5 and nSec 7. The
+        ' result is 14*3600 + 5*60 + 7 = 50707.
         Dim nHour, nMin, nSec, h As Integer
         Dim iNow1 As String = ""
         Dim sNum As String = ""
@@ -1430,11 +1430,11 @@ doneGCF:
             If Char.IsDigit(iNow1.Substring(h)) Then sNum = sNum & iNow1(h)
         Next h
 
-        nHour = CSng(sNum)
-        nMin = nHour \ 10000
-        nSec = (nHour \ 100) - (nMin * 100)
-        nHour = nHour - (nMin * 10000) - (nSec * 100)
-        iNow = (nMin * 3600) + (nSec * 60) + nHour
+        nSec = CSng(sNum)
+        nHour = nSec \ 10000
+        nMin = (nSec \ 100) - (nHour * 100)
+        nSec = nSec - (nHour * 10000) - (nMin * 100)
+        iNow = (nHour * 3600) + (nMin * 60) + nSec
     End Function
 
     Public Sub SetDecimalsMax(ByRef txtDecimals As TextBox, ByVal maxDecimals As Short, _
