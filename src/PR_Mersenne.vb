@@ -206,7 +206,7 @@ Public Class PR_Mersenne
         Dim p As BigInteger = pMersenne(iPerfect)
 
         rtbPN_Begin.Text = "The " & iPerfect & nSuffix(iPerfect) & " Mersenne prime's exponent is p = " & _
-                                   CStr(pMersenne(iPerfect).ToString("#,###"))
+                                   pMersenne(iPerfect).ToString("#,###")
         rtbPN_Begin.SelectAll()
         rtbPN_Begin.SelectionFont = New Font("SanSerif", 10, FontStyle.Regular)
         rtbPN_Begin.SelectionAlignment = HorizontalAlignment.Center
@@ -218,20 +218,20 @@ Public Class PR_Mersenne
         ' Each length is taken before the next append. That makes l1..l2 span the p after "M" and
         ' l3..l4 the p after "2".
         l1 = CShort(rtbPN_Begin1.TextLength)
-        rtbPN_Begin1.Text &= CStr(p.ToString("#,###"))
+        rtbPN_Begin1.Text &= p.ToString("#,###")
         l2 = CShort(rtbPN_Begin1.TextLength)
         rtbPN_Begin1.Text &= " = 2"
         l3 = CShort(rtbPN_Begin1.TextLength)
-        rtbPN_Begin1.Text &= CStr(pMersenne(iPerfect).ToString("#,###"))
+        rtbPN_Begin1.Text &= pMersenne(iPerfect).ToString("#,###")
         l4 = CShort(rtbPN_Begin1.TextLength)
-        rtbPN_Begin1.Text &= " - 1 = " & CStr(mExpSq.ToString("#,###"))
+        rtbPN_Begin1.Text &= " - 1 = " & mExpSq.ToString("#,###")
         rtbPN_Begin1.SelectAll()
         rtbPN_Begin1.SelectionFont = New Font("SanSerif", 10, FontStyle.Regular)
         rtbPN_Begin1.SelectionAlignment = HorizontalAlignment.Center
-        rtbPN_Begin1.Select(l1, CShort(l2 - l1))                          ' "M##" are identified as math characters
+        rtbPN_Begin1.Select(l1, l2 - l1)                          ' "M##" are identified as math characters
         rtbPN_Begin1.SelectionFont = New Font("SanSerif", 7, FontStyle.Regular)
         rtbPN_Begin1.SelectionCharOffset = -2
-        rtbPN_Begin1.Select(l3, CShort(l4 - l3))                          ' "##" on the right are identified as math characters
+        rtbPN_Begin1.Select(l3, l4 - l3)                          ' "##" on the right are identified as math characters
         rtbPN_Begin1.SelectionFont = New Font("SanSerif", 7, FontStyle.Regular)
         rtbPN_Begin1.SelectionCharOffset = 6
 
@@ -249,10 +249,10 @@ Public Class PR_Mersenne
         rtbPN1.SelectAll()
         rtbPN1.SelectionFont = New Font("SanSerif", 10, FontStyle.Regular)
         rtbPN1.SelectionAlignment = HorizontalAlignment.Center
-        rtbPN1.Select(l1, CShort(l2 - l1))                          ' "##-1" are identified as math characters
+        rtbPN1.Select(l1, l2 - l1)                          ' "##-1" are identified as math characters
         rtbPN1.SelectionFont = New Font("SanSerif", 7, FontStyle.Regular)
         rtbPN1.SelectionCharOffset = 6
-        rtbPN1.Select(l3, CShort(l4 - l3))                          ' "##" on the right are identified as math characters
+        rtbPN1.Select(l3, l4 - l3)                          ' "##" on the right are identified as math characters
         rtbPN1.SelectionFont = New Font("SanSerif", 7, FontStyle.Regular)
         rtbPN1.SelectionCharOffset = 6
 
@@ -266,16 +266,16 @@ Public Class PR_Mersenne
         l2 = CShort(rtbPN2.TextLength)
         rtbPN2.Text &= ") " & Form1.multSign & " (2"
         l3 = CShort(rtbPN2.TextLength)
-        rtbPN2.Text &= CStr(p.ToString("#,###"))
+        rtbPN2.Text &= p.ToString("#,###")
         l4 = CShort(rtbPN2.TextLength)
         rtbPN2.Text &= " - 1)"
         rtbPN2.SelectAll()
         rtbPN2.SelectionFont = New Font("SanSerif", 10, FontStyle.Regular)
         rtbPN2.SelectionAlignment = HorizontalAlignment.Center
-        rtbPN2.Select(l1, CShort(l2 - l1))                          ' "##-1" are identified as math characters
+        rtbPN2.Select(l1, l2 - l1)                          ' "##-1" are identified as math characters
         rtbPN2.SelectionFont = New Font("SanSerif", 7, FontStyle.Regular)
         rtbPN2.SelectionCharOffset = 6
-        rtbPN2.Select(l3, CShort(l4 - l3))                          ' "##" on the right are identified as math characters
+        rtbPN2.Select(l3, l4 - l3)                          ' "##" on the right are identified as math characters
         rtbPN2.SelectionFont = New Font("SanSerif", 7, FontStyle.Regular)
         rtbPN2.SelectionCharOffset = 6
 
@@ -375,16 +375,16 @@ Public Class PR_Mersenne
         mersenneNumber = zF.BigSub(zF.BigExp(2, mersenneIndex), 1)
         rtbMnLine1.Text = "M"                   ' Generate the Mersenne Number
         l1 = CShort(rtbMnLine1.TextLength)
-        rtbMnLine1.Text &= CStr(mersenneIndex.ToString("#,###"))
+        rtbMnLine1.Text &= mersenneIndex.ToString("#,###")
         l2 = CShort(rtbMnLine1.TextLength)
         rtbMnLine1.Text &= "  =  (2"
         l3 = CShort(rtbMnLine1.TextLength)
-        rtbMnLine1.Text &= CStr(mersenneIndex.ToString("#,###"))
+        rtbMnLine1.Text &= mersenneIndex.ToString("#,###")
         l4 = CShort(rtbMnLine1.TextLength)
 
         Select Case mersenneIndex
             Case 2 To 166
-                rtbMnLine1.Text &= " - 1)  =  " & CStr(mersenneNumber.ToString("#,###"))
+                rtbMnLine1.Text &= " - 1)  =  " & mersenneNumber.ToString("#,###")
 
             Case 167
                 ' For n = 167 the line ends with this fixed text, not with mersenneNumber.
@@ -396,10 +396,10 @@ Public Class PR_Mersenne
         rtbMnLine1.SelectionAlignment = HorizontalAlignment.Center
         ' l1..l2 are the digits after "M", which are lowered. l3..l4 are the digits after "(2",
         ' which are raised.
-        rtbMnLine1.Select(l1, CShort(l2 - l1))                        ' "M/n = 2^" are identified as math characters
+        rtbMnLine1.Select(l1, l2 - l1)                        ' "M/n = 2^" are identified as math characters
         rtbMnLine1.SelectionFont = New Font("SanSerif", 7, FontStyle.Regular)
         rtbMnLine1.SelectionCharOffset = -2
-        rtbMnLine1.Select(l3, CShort(l4 - l3))                          ' "##" on the right are identified as math characters
+        rtbMnLine1.Select(l3, l4 - l3)                          ' "##" on the right are identified as math characters
         rtbMnLine1.SelectionFont = New Font("SanSerif", 7, FontStyle.Regular)
         rtbMnLine1.SelectionCharOffset = 6
 
@@ -444,7 +444,7 @@ Public Class PR_Mersenne
                 rtbIsPrime.SelectAll()
                 rtbIsPrime.SelectionFont = New Font("SanSerif", 9, FontStyle.Regular)
                 rtbIsPrime.SelectionAlignment = HorizontalAlignment.Center
-                lblCarryover.Text = "From the left side of this sheet, n = " & CStr(mersenneIndex.ToString("#,###")) & _
+                lblCarryover.Text = "From the left side of this sheet, n = " & mersenneIndex.ToString("#,###") & _
                                      " generates the 9th perfect number."
                 ' Setting SelectedIndex fires cboN_SelectedIndexChanged, so index 8 (item "9")
                 ' makes iPerfect 9, the slot of 61 in pMersenne. SelectedIndex is always k - 1.
@@ -462,7 +462,7 @@ Public Class PR_Mersenne
                 rtbIsPrime.SelectAll()
                 rtbIsPrime.SelectionFont = New Font("SanSerif", 9, FontStyle.Regular)
                 rtbIsPrime.SelectionAlignment = HorizontalAlignment.Center
-                lblCarryover.Text = "From the left side of this sheet, n = " & CStr(mersenneIndex.ToString("#,###")) & _
+                lblCarryover.Text = "From the left side of this sheet, n = " & mersenneIndex.ToString("#,###") & _
                                      " generates the 10th perfect number."
                 cboN.SelectedIndex = 9
 
@@ -487,7 +487,7 @@ Public Class PR_Mersenne
                 rtbIsPrime.SelectAll()
                 rtbIsPrime.SelectionFont = New Font("SanSerif", 9, FontStyle.Regular)
                 rtbIsPrime.SelectionAlignment = HorizontalAlignment.Center
-                lblCarryover.Text = "From the left side of this sheet, n = " & CStr(mersenneIndex.ToString("#,###")) & _
+                lblCarryover.Text = "From the left side of this sheet, n = " & mersenneIndex.ToString("#,###") & _
                                      " generates the 11th perfect number."
                 cboN.SelectedIndex = 10
 
@@ -505,7 +505,7 @@ Public Class PR_Mersenne
                 rtbIsPrime.SelectAll()
                 rtbIsPrime.SelectionFont = New Font("SanSerif", 9, FontStyle.Regular)
                 rtbIsPrime.SelectionAlignment = HorizontalAlignment.Center
-                lblCarryover.Text = "From the left side of this sheet, n = " & CStr(mersenneIndex.ToString("#,###")) & _
+                lblCarryover.Text = "From the left side of this sheet, n = " & mersenneIndex.ToString("#,###") & _
                                      " generates the 12th perfect number."
                 cboN.SelectedIndex = 11
 
@@ -629,7 +629,7 @@ Public Class PR_Mersenne
                 For i = 1 To cboN.Items.Count
                     If mersenneIndex = pMersenne(CInt(i)) Then
                         kPerfect = CShort(i)                    ' k is the associated Mersenne prime index within pMersenne().  Accounts for the 0 index of zero.
-                        lblCarryover.Text = "From the left side of this sheet, n = " & CStr(mersenneIndex.ToString("#,###")) & _
+                        lblCarryover.Text = "From the left side of this sheet, n = " & mersenneIndex.ToString("#,###") & _
                                              " generates the " & kPerfect & nSuffix(kPerfect) & " perfect number."
                         cboN.SelectedIndex = CInt(kPerfect - 1)         ' n is one less than the Perfect Number index
                         Exit Sub

@@ -1014,7 +1014,7 @@ doneGCF:
     Public Sub Print(ByVal printForm As Form)
 
         Dim vbPrintForm As New Microsoft.VisualBasic.PowerPacks.Printing.PrintForm
-        vbPrintForm.Form = CType(printForm, Form)
+        vbPrintForm.Form = printForm
         Dim result As DialogResult
 
         Select Case Form1.printDevice
