@@ -25,8 +25,8 @@ Public Class GL
         Dim LCM As Long = 1
         Dim zValues() As Long = New Long(20) {}
         Dim sTarget() As Long = New Long(1000) {}
-        Dim Bucket(78536) As Long
-        Dim Primes2(78536) As Long
+        Dim Bucket(MAXPRIMES) As Long
+        Dim Primes2(MAXPRIMES) As Long
         rtbResults.Text = "" 'Clear the results that may have been there before a second calculation took place'
         Dim NumberString As String = txtInput.Text
 

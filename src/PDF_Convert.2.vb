@@ -115,7 +115,7 @@ Partial Public Class PDF_Convert
         ' Stops before any panel is filled when either value failed to read.
         If iError > 0 Then Exit Sub
 
-        FractionPiecesLimit(a, 1000000, aNum, aDenom)
+        FractionPiecesLimit(a, DENOM_LIMIT, aNum, aDenom)
         ' The mixed-number breakdown appears only for an improper fraction, where the numerator's
         ' magnitude is at least the denominator.
         If Math.Abs(aNum) >= aDenom Then
@@ -134,7 +134,7 @@ Partial Public Class PDF_Convert
 
         End If
 
-        FractionPiecesLimit(b, 1000000, bNum, bDenom)
+        FractionPiecesLimit(b, DENOM_LIMIT, bNum, bDenom)
         If Math.Abs(bNum) >= bDenom Then
             Call Me.pnlMixed.Show()
             Call Me.grpB.Show()

@@ -16,7 +16,7 @@ Partial Public Class PDF_FractionOperations
         readValues()
         If iError > 0 Then Exit Sub
 
-        zF.FractionPiecesLimit(a, 1000000, aNum, aDenom)
+        zF.FractionPiecesLimit(a, DENOM_LIMIT, aNum, aDenom)
         ' The mixed-number steps appear only when the fraction is improper, that is, when the
         ' numerator's magnitude is at least the denominator. This assumes aDenom is positive.
         If Math.Abs(aNum) >= aDenom Then
@@ -35,7 +35,7 @@ Partial Public Class PDF_FractionOperations
         ' "b" follows the same mixed-number path as "a" and uses the same outString variables.
         ' Those are overwritten here, so their values for "a" are no longer available after this
         ' point.
-        zF.FractionPiecesLimit(b, 1000000, bNum, bDenom)
+        zF.FractionPiecesLimit(b, DENOM_LIMIT, bNum, bDenom)
         If Math.Abs(bNum) >= bDenom Then
             pnlMixed.Show()
             grpB.Show()

@@ -7,7 +7,7 @@ Public Class PR_Factorization
         rtbAllFactors.Text = ""
         radCommaYes.Checked = True
         ' This uses the same limit as the maximum check in btnGo_Click, so keep the two in step.
-        lblMaxValue.Text = "Maximum value is" & vbCrLf & RF(1001000250000, 0)
+        lblMaxValue.Text = "Maximum value is" & vbCrLf & RF(LARGEST_N, 0)
         btnCloseForm.Select()
     End Sub
 
@@ -64,8 +64,8 @@ Public Class PR_Factorization
                          MessageBoxIcon.Exclamation)
             txtStartingValue.Select()
             Exit Sub
-        ElseIf numb > 1001000250000 Then
-            Dim result = MessageBox.Show("The maximum value for prime factorization is" & RF(1001000250000, 0) & ".  Please enter a smaller number.", _
+        ElseIf numb > LARGEST_N Then
+            Dim result = MessageBox.Show("The maximum value for prime factorization is" & RF(LARGEST_N, 0) & ".  Please enter a smaller number.", _
                          "Maximum value violation", _
                          MessageBoxButtons.OK, _
                          MessageBoxIcon.Exclamation)

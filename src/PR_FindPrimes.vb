@@ -43,8 +43,8 @@ Public Class PR_FindPrimes
                 Exit Sub
             End Try
             ' The first i primes use indices 0 to i - 1, so this cap keeps reads within the table.
-            If i > 78536 Then
-                dr = MessageBox.Show("The maximum number of prime numbers allowed is " & 78536 & ".  Please enter a smaller number.", "Maximum value violation", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            If i > MAXPRIMES Then
+                dr = MessageBox.Show("The maximum number of prime numbers allowed is " & MAXPRIMES & ".  Please enter a smaller number.", "Maximum value violation", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 ResetTextboxes() : Exit Sub
             ElseIf i < 1 Then
                 dr = MessageBox.Show("The minimum number of prime numbers allowed is 1.  Please enter a larger number.", "Minimum value violation", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -75,8 +75,8 @@ Public Class PR_FindPrimes
                 ResetTextboxes()
                 Exit Sub
             End Try
-            If n > 1000500 Then
-                dr = MessageBox.Show("Prime numbers are limited to " & 1000500 & ".  Please enter a smaller number.", "Maximum value violation", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            If n > BIGGESTALLOWABLEPRIME Then
+                dr = MessageBox.Show("Prime numbers are limited to " & BIGGESTALLOWABLEPRIME & ".  Please enter a smaller number.", "Maximum value violation", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 ResetTextboxes() : Exit Sub
             ElseIf n < 3 Then
                 rtbResults.Text = "There are no prime numbers less than " & Format(n, "#,##0") : ResetTextboxes()
@@ -87,7 +87,7 @@ Public Class PR_FindPrimes
                 rtbResults.Text = "The prime numbers less than " & Format(n, "#,##0") & " are:" & vbCrLf & vbCrLf & "2" : i = 1
                 ' The loop starts at 1 because 2 is already written, and i starts at 1 to count
                 ' it. Exit For relies on the table being in ascending order.
-                For m = 1 To 78536
+                For m = 1 To MAXPRIMES
                     If primes(m) < n Then
                         i += 1
                         If radCommaYes.Checked = True Then rtbResults.Text &= ", " & Format(primes(m), "#,##0") Else rtbResults.Text &= ", " & primes(m)
@@ -119,15 +119,15 @@ Public Class PR_FindPrimes
             If m > n Then    'swap so that m is the low end of the range
                 Dim p As Long = m : m = n : n = p
             End If
-            If n > 1000500 Then
-                dr = MessageBox.Show("Prime numbers are limited to " & 1000500 & ".  Please enter a smaller number.", "Maximum value violation", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            If n > BIGGESTALLOWABLEPRIME Then
+                dr = MessageBox.Show("Prime numbers are limited to " & BIGGESTALLOWABLEPRIME & ".  Please enter a smaller number.", "Maximum value violation", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 ResetTextboxes()
                 Exit Sub
             Else
                 Dim I1 As Long = 0   'counter I1 is used to eliminate a blank first line which otherwise can occur with returning to numbers >= m because of a "CrLf"
                 rtbResults.Text = "The prime numbers between " & Format(m, "#,##0") & " and " & Format(n, "#,##0") & " are:" & vbCrLf & vbCrLf
                 i = 0
-                For k = 0 To 78536  'maximum index of the primes array
+                For k = 0 To MAXPRIMES  'maximum index of the primes array
                     ' Both ends of the range are inclusive.
                     If primes(k) >= m And primes(k) <= n Then
                         i += 1                  'increment total number of primes in the group
@@ -166,12 +166,12 @@ Public Class PR_FindPrimes
             If n < 2 Then
                 dr = MessageBox.Show("Prime numbers must be greater than or equal to 2.  Please enter a larger number.", "Minimum value violation", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 ResetTextboxes() : Exit Sub
-            ElseIf n > 1001000250000 Then
-                dr = MessageBox.Show("Prime numbers are limited to " & Format(1001000250000, "#,##0") & ".  Please enter a smaller number.", "Maximum value violation", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            ElseIf n > LARGEST_N Then
+                dr = MessageBox.Show("Prime numbers are limited to " & Format(LARGEST_N, "#,##0") & ".  Please enter a smaller number.", "Maximum value violation", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 ResetTextboxes() : Exit Sub
             Else
                 rtbResults.Text = ""
-                For i = 0 To 78536   ' search the table of primes
+                For i = 0 To MAXPRIMES   ' search the table of primes
                     If ExpLong(primes(i), 2) > n Then 'if n < primes(i)^2 then we have tested enough primes to show n is prime
                         Exit For
                     ElseIf n Mod primes(i) = 0 Then    'found a factor so n is not prime
@@ -206,8 +206,8 @@ Public Class PR_FindPrimes
             Dim key(CHARTCOUNT) As Integer   'record the number of primes in the range of numbers covered by that key
             For i = 0 To CHARTCOUNT : key(i) = 0 : Next i
             Dim ix As Integer
-            For n = 0 To 78536 ' walk the primes array
-                If primes(n) > 1000000 Then Exit For ' we are only testing to one million
+            For n = 0 To MAXPRIMES ' walk the primes array
+                If primes(n) > BIGGESTPRIMEINTABLE Then Exit For ' we are only testing to one million
                 ' The bucket is 1 plus (p rounded down to a multiple of 10,000) / 10,000. Example:
                 ' 10,007 gives 1 + 10,000 / 10,000 = 2, so bucket 2 holds 10,000 to 19,999. Primes
                 ' below 1,000,000 land in buckets 1 to 100, which fits key only while CHARTCOUNT

@@ -561,7 +561,7 @@ Public Class PR_Mersenne
                 '       C H E C K   F O R   P R I M E   ( 2 ^ n   -   1 )
                 ' =========================================================================
 
-                For i = 0 To 78536
+                For i = 0 To MAXPRIMES
 
                     ' Stopping at the first prime whose square exceeds mNumber holds only if
                     ' zPrime.primes is ascending. Past that point no further prime can be the

@@ -8,7 +8,7 @@ Public Class PR_TwinPrimes
 	''' This array runs parallel to primes over indices 0 to 78,536. Entry k is 1 when primes(k) is
 	''' a member of a twin pair.
 	''' </summary>
-	Public Shared twinPrimes(78536) As Long
+	Public Shared twinPrimes(MAXPRIMES) As Long
 
 	Public Shared multSign As Char = Form1.multSign
 
@@ -76,9 +76,9 @@ Public Class PR_TwinPrimes
 
 			End If
 
-			If i > 8172 Then
+			If i > MAXTWINPRIMES Then
 				Dim Dialog As DialogResult
-				Dialog = MessageBox.Show("The maximum number of twin primes allowed is " & 8172 & ".  Please enter a smaller number.", "Maximum value violation", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+				Dialog = MessageBox.Show("The maximum number of twin primes allowed is " & MAXTWINPRIMES & ".  Please enter a smaller number.", "Maximum value violation", MessageBoxButtons.OK, MessageBoxIcon.Warning)
 				ResetTextboxes()
 				Exit Sub
 			ElseIf i < 1 Then
@@ -134,7 +134,7 @@ Public Class PR_TwinPrimes
 
 			End If
 
-			If n > 1000500 Then
+			If n > BIGGESTALLOWABLEPRIME Then
 				Dim Dialog As DialogResult
 				Dialog = MessageBox.Show("Prime numbers are limited to " & 1000500L & ".  Please enter a smaller number.", "Maximum value violation", MessageBoxButtons.OK, MessageBoxIcon.Warning)
 				ResetTextboxes()
@@ -197,7 +197,7 @@ Public Class PR_TwinPrimes
 				n = c
             End If
 
-            If n > 1000500 Then
+            If n > BIGGESTALLOWABLEPRIME Then
                 Dim Dialog As DialogResult
                 Dialog = MessageBox.Show("Prime numbers are limited to " & 1000500L & ".  Please enter a smaller number.", "Maximum value violation", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 ResetTextboxes()
@@ -256,16 +256,16 @@ Public Class PR_TwinPrimes
                 Dialog = MessageBox.Show("Prime numbers must be greater than or equal to 2.  Please enter a larger number.", "Minimum value violation", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 ResetTextboxes()
                 Exit Sub
-            ElseIf c > 1001000250000 Then
+            ElseIf c > LARGEST_N Then
                 Dim Dialog As DialogResult
-                Dialog = MessageBox.Show("Prime numbers are limited to " & Format(1001000250000, "#,##0") & ".  Please enter a smaller number.", "Maximum value violation", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                Dialog = MessageBox.Show("Prime numbers are limited to " & Format(LARGEST_N, "#,##0") & ".  Please enter a smaller number.", "Maximum value violation", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 ResetTextboxes()
                 Exit Sub
             Else
 
                 rtbResults.Text = ""
 
-                For j = 0 To 78536
+                For j = 0 To MAXPRIMES
                     ' The ^ operator returns a Double, so squaring a large prime cannot overflow
                     ' Long. The loop stops at the first prime whose square exceeds c.
                     If primes(j) ^ 2 > c Then Exit For
@@ -307,7 +307,7 @@ Public Class PR_TwinPrimes
                     finish = c - 2
                 End If
 
-                For j = 0 To 78536
+                For j = 0 To MAXPRIMES
                     If primes(j) ^ 2 > finish Then Exit For
                     If finish Mod primes(j) = 0 Then
                         rtbResults.Text += (ControlChars.CrLf & ControlChars.Tab & "However, its potential twin, " & Format(finish, "#,##0") & " is not prime." & ControlChars.CrLf)
@@ -342,8 +342,8 @@ Public Class PR_TwinPrimes
 				countNBrun(j) = 0
 			Next
 
-			For j = 0 To 78536
-				If primes(j) > 1000000 Then Exit For
+			For j = 0 To MAXPRIMES
+				If primes(j) > BIGGESTPRIMEINTABLE Then Exit For
 				' Bucket index is 1 + floor(p / 10,000). Example: 23,459 becomes 20,000 / 10,000 +
 				' 1 = 3, the bucket for 20,000 to 29,999. Primes up to 1,000,000 give at most
 				' index 100 = CHARTCOUNT. Index 0 holds the grand total.
@@ -352,8 +352,8 @@ Public Class PR_TwinPrimes
 				countMBrun(i) += 1
 			Next
 
-			For j = 0 To 78536
-				If primes(j) > 1000000 Then Exit For
+			For j = 0 To MAXPRIMES
+				If primes(j) > BIGGESTPRIMEINTABLE Then Exit For
 				' This counts primes that belong to a pair, not pairs. A prime in two pairs, such
 				' as 5, is counted once, and the two members of a pair may fall in different
 				' buckets.

@@ -507,8 +507,8 @@ Module zF
         ' The first N0 from 1 to 1,000,000 whose multiple lands within 0.0000005 of a whole number
         ' becomes the denominator. Being the smallest, it gives the fraction in lowest terms.
         ' Example: 2.75 first becomes whole at N0 = 4, giving 11/4.
-        For N0 = 1 To 1000000
-            If Abs(N0 * inputValue - Round(N0 * inputValue, 0)) < 0.0000005 Then
+        For N0 = 1 To DENOM_LIMIT
+            If Abs(N0 * inputValue - Round(N0 * inputValue, 0)) < SMALLTOLERANCE Then
                 L0 = N0
                 remainder = Round(N0 * inputValue, 0)
                 Exit For
@@ -547,7 +547,7 @@ Module zF
         ' Same search as WriteFraction but bounded by limit. When no denominator up to limit fits,
         ' both strings are "NA" instead of "0".
         For N0 = 1 To limit
-            If Abs(N0 * inputValue - Round(N0 * inputValue, 0)) < 0.0000005 Then
+            If Abs(N0 * inputValue - Round(N0 * inputValue, 0)) < SMALLTOLERANCE Then
                 L0 = N0
                 remainder = Round(N0 * inputValue, 0)
                 success = 1
@@ -583,7 +583,7 @@ Module zF
         Dim N0, i1 As Integer
         Dim success As Short = 0
         For N0 = 1 To limit
-            If Abs(N0 * inputValue - Round(N0 * inputValue, 0)) < 0.0000005 Then
+            If Abs(N0 * inputValue - Round(N0 * inputValue, 0)) < SMALLTOLERANCE Then
                 denominator = N0
                 numerator = Round(N0 * inputValue, 0)
                 success = 1
@@ -617,8 +617,8 @@ Module zF
         ' multiplier up to 1,000,000 works, all four arguments are left as passed.
         Dim nMult As Long
         For nMult = 1 To 1000000
-            If Abs(nMult * a - Round(nMult * a, 0)) < 0.0000005 And Abs(nMult * b - Round(nMult * b, 0)) < 0.0000005 _
-                    And Abs(nMult * c - Round(nMult * c, 0)) < 0.0000005 Then
+            If Abs(nMult * a - Round(nMult * a, 0)) < SMALLTOLERANCE And Abs(nMult * b - Round(nMult * b, 0)) < SMALLTOLERANCE _
+                    And Abs(nMult * c - Round(nMult * c, 0)) < SMALLTOLERANCE Then
                 a = Round(nMult * a, 0)
                 b = Round(nMult * b, 0)
                 c = Round(nMult * c, 0)
@@ -644,7 +644,7 @@ Module zF
                 GoTo nextn
             End If
             For nMult = 1 To 1000000
-                If Abs(nMult * inputArray(n) - Round(nMult * inputArray(n), 0)) < 0.0000005 Then
+                If Abs(nMult * inputArray(n) - Round(nMult * inputArray(n), 0)) < SMALLTOLERANCE Then
                     nInt(n) = nMult
                     Exit For
                 End If
@@ -878,8 +878,8 @@ doneGCF:
         F1 = 1
         ' The sign is dropped, so -0.5 is written the same as 0.5.
         inputValue = Abs(inputValue)
-        For N0 = 1 To 1000000
-            If Abs(N0 * inputValue - Round(N0 * inputValue, 0)) < 0.0000005 Then
+        For N0 = 1 To DENOM_LIMIT
+            If Abs(N0 * inputValue - Round(N0 * inputValue, 0)) < SMALLTOLERANCE Then
                 F1 = N0
                 NumerCoef = Round(N0 * inputValue, 0)
                 Exit For
@@ -1225,13 +1225,13 @@ doneGCF:
         WriteComplex = ""
         ' Parts within 0.00000001 of zero count as zero. A coefficient of exactly 1 or -1 prints
         ' as a bare i. Example: (3, -2) gives "3  -  2 i" and (0, -1) gives "- i".
-        If Abs(a) < 0.00000001 And Abs(b) < 0.00000001 Then
+        If Abs(a) < ALMOSTZERO And Abs(b) < ALMOSTZERO Then
             WriteComplex = 0
             Exit Function
         End If
-        If Abs(a) > 0.00000001 Then
+        If Abs(a) > ALMOSTZERO Then
             WriteComplex = RF(a, nRound).ToString
-            If Abs(b) < 0.00000001 Then Exit Function
+            If Abs(b) < ALMOSTZERO Then Exit Function
             If b > 0 Then
                 If b = 1 Then WriteComplex = WriteComplex & "  +  i"
                 If b <> 1 Then WriteComplex = WriteComplex & "  +  " & RF(Abs(b), nRound) & " i"
@@ -1241,7 +1241,7 @@ doneGCF:
             End If
             Exit Function
         End If
-        If Abs(b) < 0.00000001 Then
+        If Abs(b) < ALMOSTZERO Then
             WriteComplex = "0"
         ElseIf b > 0 Then
             If b = 1 Then WriteComplex = WriteComplex & " i"
@@ -1255,13 +1255,13 @@ doneGCF:
     Public Function WriteComplex0(ByVal a As Double, ByVal b As Double, ByVal nRound As Short) As String
         ' Same layout as WriteComplex, with fixed decimals from RF0.
         WriteComplex0 = ""
-        If Abs(a) < 0.00000001 And Abs(b) < 0.00000001 Then
+        If Abs(a) < ALMOSTZERO And Abs(b) < ALMOSTZERO Then
             WriteComplex0 = 0
             Exit Function
         End If
-        If Abs(a) > 0.00000001 Then
+        If Abs(a) > ALMOSTZERO Then
             WriteComplex0 = RF0(a, nRound).ToString
-            If Abs(b) < 0.00000001 Then Exit Function
+            If Abs(b) < ALMOSTZERO Then Exit Function
             If b > 0 Then
                 If b = 1 Then WriteComplex0 = WriteComplex0 & "  +  i"
                 If b <> 1 Then WriteComplex0 = WriteComplex0 & "  +  " & RF0(Abs(b), nRound) & " i"
@@ -1271,7 +1271,7 @@ doneGCF:
             End If
             Exit Function
         End If
-        If Abs(b) < 0.00000001 Then
+        If Abs(b) < ALMOSTZERO Then
             WriteComplex0 = "0"
         ElseIf b > 0 Then
             If b = 1 Then WriteComplex0 = WriteComplex0 & " i"

@@ -9,7 +9,7 @@ Partial Module zPrime
         If nTest < 2 Then Return False
         If nTest < 4 Then Return True
 
-        For i As Long = 0 To 78536 'This is a hard coded fudge figure for the upper index of the prime table.
+        For i As Long = 0 To MAXPRIMES 'the upper index of the prime table
             ' Trial division stops once the prime squared exceeds nTest, since any composite has a
             ' factor no larger than its square root. For 49, 7^2 = 49 is not greater, so 7 is
             ' still tried.
