@@ -12,7 +12,7 @@ Public Class GlossaryTests
     End Sub
 
     <Fact>
-    Public Sub MendedDefinitionsStateTheRightMathematics()
+    Public Sub EvenFunctionAndSeriesStateTheRightMathematics()
         Using glossary As New Glossary
             glossary.frmGlossary_1.Show()
             RaiseClick(glossary.frmGlossary_1.lblEvenFunction)
