@@ -37,9 +37,9 @@ Public Class GL
         zValues(0) = UBound(NumString)
         TE = zValues(0)
         For D = 0 To UBound(NumString)
-            ' An entry that is not a number, such as the default "Enter Values" text, a
-            ' blank entry or a trailing comma, stops the click with a message. Math.Round uses banker's rounding,
-            ' so 2.5 becomes 2.
+            ' An entry that is not a number, such as the default "Enter Values" text, a blank entry
+            ' or a trailing comma, stops the click with a message. Math.Round uses banker's
+            ' rounding, so 2.5 becomes 2.
             If Not IsNumeric(Trim(NumString(D))) Then
                 MessageBox.Show("Please enter numbers separated by commas.", "Input", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Exit Sub
