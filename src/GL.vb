@@ -23,7 +23,7 @@ Public Class GL
         Dim NumString() As String
         Dim GCF As Long = 1
         Dim LCM As Long = 1
-        Dim zValues() As Long = New Long(20) {}
+        Dim zValues() As Long
         Dim sTarget() As Long = New Long(1000) {}
         Dim Bucket(MAXPRIMES) As Long
         Dim Primes2(MAXPRIMES) As Long
