@@ -81,9 +81,16 @@ Public Class RT_SimplifyRoot
     End Sub
 
     Private Sub btnGo_Click(sender As System.Object, e As System.EventArgs) Handles btnGo.Click
-        ' CLng rounds a decimal entry to a whole number and throws for text that is not numeric.
-        ' The range checks below run only after this conversion.
-        radicand(0) = CLng(txtRadicand.Text)
+        ' CLng rounds a decimal entry to a whole number. Text that is not a number, such as the
+        ' "Enter Value" placeholder, shows a message before the range checks below.
+        Try
+            radicand(0) = CLng(txtRadicand.Text)
+        Catch ex As Exception
+            Dim msgResult As DialogResult
+            msgResult = MessageBox.Show("Please enter a whole number in the text box for the radicand (i.e., the number for which you wish to simplify a root)", "Radicand value violation", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            txtRadicand.Select()
+            Exit Sub
+        End Try
 
         If radicand(0) < 2 Then
             Dim msgResult As DialogResult

@@ -39,4 +39,12 @@ Public Class RootTests
         Assert.Equal("6 " & Form1.sqRootSign & " 2", form.lblFinalResult.Text.Trim())
         form.Close()
     End Sub
+
+    <Fact>
+    Public Sub TextThatIsNotANumberAsksForANumber()
+        Dim form As New RT_SimplifyRoot
+        form.Show()
+        Assert.Equal({"Radicand value violation"}, CaptionsShownBy(Sub() form.btnGo.PerformClick()))
+        form.Close()
+    End Sub
 End Class
